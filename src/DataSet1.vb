@@ -1,0 +1,2 @@
+Partial Class DataSet1
+End Class

@@ -1,0 +1,52 @@
+Imports System.Net
+
+Public Class formAggiornaArchivio
+    Public file As String = "http://www.archive-host.example/downloads/archivio.zip"
+    Public DestinationFile As String = GlobalVar.folderAppData & GlobalVar.ArchivioZip
+    Private wc As WebClient
+
+    Private Sub formAggiornaArchivio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ProgressBar1.Minimum = 0
+        ProgressBar1.Value = 0
+    End Sub
+
+    Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
+        'Estrarre il nuovo archivio e re-inizializzare il grid
+        formArchivio.ColonneTableAdapter.Fill(formArchivio.archivioEurojackpotDataSet.Estrazioni)
+        formArchivio.txtPos.Text = "1"
+        formArchivio.lblCount.Text = "di " & formArchivio.colonneBindingSource.Count
+        Inizializza.ColonneVincenti()
+
+
+        Me.Dispose()
+    End Sub
+
+    Private Sub btnButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
+        wc = New WebClient
+        AddHandler wc.DownloadProgressChanged, AddressOf OnDownloadProgressChanged
+        AddHandler wc.DownloadFileCompleted, AddressOf OnFileDownloadCompleted
+        wc.DownloadFileAsync(New Uri(file), DestinationFile)
+    End Sub
+
+    Private Sub OnDownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
+        Dim bytesIn As Long = e.BytesReceived
+        Dim totalBytes As Long = e.TotalBytesToReceive
+        Dim percentage As Integer = e.ProgressPercentage
+        ProgressBar1.Minimum = 0
+        ProgressBar1.Maximum = totalBytes
+        ProgressBar1.Value = bytesIn
+    End Sub
+
+    Private Sub OnFileDownloadCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+        If e.Cancelled Then
+        ElseIf Not e.Error Is Nothing Then
+            MsgBox(Traduci.tradDirect("ATTENZIONE: aggiornamento archivio terminato con errori."))
+        Else
+            MsgBox(Traduci.tradDirect("Aggiornamento archivio terminato con successo"))
+            'Inizializza il DATAGRID del main
+            Inizializza.ColonneVincenti()
+            'Non consente altri aggiornamenti
+            btnDownload.Visible = False
+        End If
+    End Sub
+End Class
