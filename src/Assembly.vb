@@ -15,6 +15,7 @@ Imports System.Runtime.InteropServices
 <Assembly: AssemblyTrademark("")> 
 
 <Assembly: ComVisible(False)>
+<Assembly: Runtime.CompilerServices.InternalsVisibleTo("Eurojackpot3000.Tests")>
 
 'Die folgende GUID bestimmt die ID der Typbibliothek, wenn dieses Projekt für COM verfügbar gemacht wird
 <Assembly: Guid("bc61816f-54aa-4348-91ed-56d7d4c700f9")> 

@@ -237,7 +237,7 @@ Public Class formMain
 
     Private Sub menuSistema_Elabora_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles toolbar_Elabora.Click, menuSistema_Elabora.Click
 
-        formElabora.ShowDialog()
+        formElaborazioneClassico.ShowDialog()
 
     End Sub
 

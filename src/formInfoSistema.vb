@@ -1,0 +1,4 @@
+' SKELETON: to be written (see its issue).
+Public Class formInfoSistema
+    Inherits formMaster
+End Class
