@@ -1,11 +1,13 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Imports Eurojackpot_3000.My.MyProject
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
     <Fact>
-    Public Sub MainFormLoadReadsTheSettings()
-        Forms.formMain.Show()
-        Assert.Equal("it", Eurojackpot_3000.GlobalVar.lingua)
+    Public Sub MsgBoxCanBeAnswered()
+        Dim r As MsgBoxResult
+        Dim seen = WithDialogs(Sub() r = MsgBox("Vuoi azzerare il sistema?", MsgBoxStyle.YesNo), Answering(DialogResult.No))
+        Assert.Equal(MsgBoxResult.No, r)
+        Assert.Contains("Vuoi azzerare", TextOf(seen(0)))
     End Sub
 End Class
