@@ -53,7 +53,7 @@ Module StampaSchedina
         If (Sched1Marcatore = 0) Then
             e.Graphics.FillEllipse(sbrush, Sched1X - Sched1DistX * pX, Sched1Y + Sched1DistY * pY, Sched1CircW, Sched1CircH)
         Else
-            e.Graphics.FillRectangle(sbrush, Sched1X + Sched1DistX * pX, Sched1Y + Sched1DistY * pY, Sched1RectW, Sched1RectH)
+            e.Graphics.FillRectangle(sbrush, Sched1X - Sched1DistX * pX, Sched1Y + Sched1DistY * pY, Sched1RectW, Sched1RectH)
         End If
     End Sub
 
@@ -72,7 +72,7 @@ Module StampaSchedina
         If (Sched1Marcatore = 0) Then
             e.Graphics.FillEllipse(sbrush, Sched1X - Sched1DistX * pX, Sched1Y + Sched1DistY * pY, Sched1CircW, Sched1CircH)
         Else
-            e.Graphics.FillRectangle(sbrush, Sched1X + Sched1DistX * pX, Sched1Y + Sched1DistY * pY, Sched1RectW, Sched1RectH)
+            e.Graphics.FillRectangle(sbrush, Sched1X - Sched1DistX * pX, Sched1Y + Sched1DistY * pY, Sched1RectW, Sched1RectH)
         End If
     End Sub
 
@@ -172,7 +172,7 @@ Module StampaSchedina
         printText5(e, sbrush, intestazioneSchedina, Sched5ScrittaFont, Sched5ScrittaFontSize, Sched5ScrittaFontBold <> 0)
     End Sub
     Public Sub printText5(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal sbrush As System.Drawing.SolidBrush, ByVal intestazioneSchedina As String, ByVal fontFamily As String, ByVal fontSize As Integer, ByVal fontBold As Boolean)
-        e.Graphics.DrawString(intestazioneSchedina, New Font(Sched5ScrittaFont, Sched5ScrittaFontSize, If(Sched5ScrittaFontBold = 0, FontStyle.Regular, FontStyle.Bold)), sbrush, Sched5ScrittaX, Sched5ScrittaY)
+        e.Graphics.DrawString(intestazioneSchedina, New Font(fontFamily, fontSize, If(fontBold = False, FontStyle.Regular, FontStyle.Bold)), sbrush, Sched5ScrittaX, Sched5ScrittaY)
     End Sub
 
 End Module

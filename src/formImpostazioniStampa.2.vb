@@ -304,7 +304,7 @@ Partial Public Class formImpostazioniStampa
         Else
             prtSetting.DefaultPageSettings.PaperSize = GlobalVar.paperSizeSched5
         End If
-        If radioSched5Oriz.Checked Then
+        If If(radioTipoSchedina1.Checked, radioSched1Oriz.Checked, radioSched5Oriz.Checked) Then
             prtSetting.DefaultPageSettings.Landscape = True
         Else
             prtSetting.DefaultPageSettings.Landscape = False
@@ -361,6 +361,10 @@ Partial Public Class formImpostazioniStampa
                 sb = New System.Drawing.SolidBrush(Color.DimGray)
             End If
         End If
+
+        GlobalVar.Sched1Marcatore = comboSched1Marcatore.SelectedIndex
+        GlobalVar.Sched1CircColor = ComboSched1CircColor.SelectedIndex
+        GlobalVar.Sched1RectColor = ComboSched1RectColor.SelectedIndex
 
         'se è un pallino salvo altezza e larghezza
         If comboSched1Marcatore.SelectedIndex = 0 Then
@@ -513,35 +517,35 @@ Partial Public Class formImpostazioniStampa
         Me.textSched5X.Text = Me.textSched5X.Text + 0.1
     End Sub
 
-    Private Sub Sched5DistUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Sched5DistUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched5DistUp.Click
         Me.textSched5DistY.Text = Me.textSched5DistY.Text - 0.1
     End Sub
 
-    Private Sub Sched5DistDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Sched5DistDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched5DistDown.Click
         Me.textSched5DistY.Text = Me.textSched5DistY.Text + 0.1
     End Sub
 
-    Private Sub Sched5DistLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Sched5DistLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched5DistLeft.Click
         Me.textSched5DistX.Text = Me.textSched5DistX.Text - 0.1
     End Sub
 
-    Private Sub Sched5DistRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Sched5DistRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched5DistRight.Click
         Me.textSched5DistX.Text = Me.textSched5DistX.Text + 0.1
     End Sub
 
-    Private Sub buttonSched5ScrittaUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonSched5ScrittaUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5ScrittaUp.Click
         Me.textSched5ScrittaY.Text = Me.textSched5ScrittaY.Text + 0.1
     End Sub
 
-    Private Sub buttonSched5ScrittaDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonSched5ScrittaDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5ScrittaDown.Click
         Me.textSched5ScrittaY.Text = Me.textSched5ScrittaY.Text - 0.1
     End Sub
 
-    Private Sub buttonSched5ScrittaLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonSched5ScrittaLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5ScrittaLeft.Click
         Me.textSched5ScrittaX.Text = Me.textSched5ScrittaX.Text - 0.1
     End Sub
 
-    Private Sub buttonSched5ScrittaRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonSched5ScrittaRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5ScrittaRight.Click
         Me.textSched5ScrittaX.Text = Me.textSched5ScrittaX.Text + 0.1
     End Sub
 
@@ -571,6 +575,16 @@ Partial Public Class formImpostazioniStampa
             upDownSched1RectW.Visible = True
             ComboSched1RectColor.Visible = True
         End If
+    End Sub
+
+    Private Sub comboSched5Marcatore_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboSched5Marcatore.SelectedIndexChanged
+        Dim pallino As Boolean = (comboSched5Marcatore.SelectedIndex = 0)
+        upDownSched5CircH.Visible = pallino
+        upDownSched5CircW.Visible = pallino
+        ComboSched5CircColor.Visible = pallino
+        upDownSched5RectH.Visible = Not pallino
+        upDownSched5RectW.Visible = Not pallino
+        ComboSched5RectColor.Visible = Not pallino
     End Sub
 
     ''' <summary>

@@ -56,7 +56,7 @@ Partial Public Class formImpostazioniStampa
         Sched1ScrittaY = CSng(textSched1ScrittaY.Text)
         My.Computer.Registry.SetValue(keyNamePrint, "Sched1ScrittaY", Sched1ScrittaY)
 
-        Sched1ScrittaFont = comboSched5ScrittaFont.Text
+        Sched1ScrittaFont = comboSched1ScrittaFont.Text
         My.Computer.Registry.SetValue(keyNamePrint, "Sched1ScrittaFont", Sched1ScrittaFont)
         ' CInt rounds instead of truncating, and halves go to the even integer. With a point as
         ' decimal separator, "10.5" becomes 10 and "11.5" becomes 12.

@@ -69,7 +69,7 @@ Public Class formStampaSchedine
         Else
             printDoc.DefaultPageSettings.PaperSize = GlobalVar.paperSizeSched5
         End If
-        If radioSched5Oriz.Checked = True Then
+        If If(radioTipoSchedina1.Checked, radioSched1Oriz.Checked, radioSched5Oriz.Checked) Then
             printDoc.DefaultPageSettings.Landscape = True
         Else
             printDoc.DefaultPageSettings.Landscape = False
@@ -186,11 +186,11 @@ Public Class formStampaSchedine
             intestazioneSchedina &= sistemaCorrente.nomeSistema
         End If
         If CheckBoxNumData.Checked = True Then
-            intestazioneSchedina &= If(intestazioneSchedina = "", "Concorso ", " - concorso ") & "18 del 04/05/2012"
+            intestazioneSchedina &= If(intestazioneSchedina = "", "Concorso ", " - concorso ") & formSistemaClassico.TextNumeroConcorso.Text & " del " & formSistemaClassico.DataSistema.Value.ToShortDateString
         End If
 
         If CheckBoxNumAnno.Checked = True Then
-            intestazioneSchedina &= If(intestazioneSchedina = "", "Concorso ", " - concorso ") & "18/2012"
+            intestazioneSchedina &= If(intestazioneSchedina = "", "Concorso ", " - concorso ") & formSistemaClassico.TextNumeroConcorso.Text & "/" & formSistemaClassico.DataSistema.Value.Year
         End If
 
         If CheckBoxNumSched.Checked = True Then
