@@ -31,6 +31,8 @@ Partial Public Class formImpostazioniStampa
     ''' 255 throws an overflow when the form is constructed.
     ''' </summary>
     Dim Sched1Marcatore_local As Byte = GlobalVar.Sched1Marcatore
+    Dim Sched1CircColor_local As Byte = GlobalVar.Sched1CircColor
+    Dim Sched1RectColor_local As Byte = GlobalVar.Sched1RectColor
     Dim Sched1RectW_local As Single = GlobalVar.Sched1RectW
     Dim Sched1REctH_local As Single = GlobalVar.Sched1RectH
     Dim Sched1CircW_local As Single = GlobalVar.Sched1CircW
@@ -57,6 +59,8 @@ Partial Public Class formImpostazioniStampa
     ''' The same 0 to 255 Byte range applies to GlobalVar.Sched5Marcatore.
     ''' </summary>
     Dim Sched5Marcatore_local As Byte = GlobalVar.Sched5Marcatore
+    Dim Sched5CircColor_local As Byte = GlobalVar.Sched5CircColor
+    Dim Sched5RectColor_local As Byte = GlobalVar.Sched5RectColor
     Dim Sched5RectW_local As Single = GlobalVar.Sched5RectW
     Dim Sched5REctH_local As Single = GlobalVar.Sched5RectH
     Dim Sched5CircW_local As Single = GlobalVar.Sched5CircW

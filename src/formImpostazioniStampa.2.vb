@@ -14,6 +14,8 @@ Partial Public Class formImpostazioniStampa
             GlobalVar.Sched1DistX = Sched1DistX_local
             GlobalVar.Sched1DistY = Sched1DistY_local
             GlobalVar.Sched1Marcatore = Sched1Marcatore_local
+            GlobalVar.Sched1CircColor = Sched1CircColor_local
+            GlobalVar.Sched1RectColor = Sched1RectColor_local
             GlobalVar.Sched1RectW = Sched1RectW_local
             GlobalVar.Sched1RectH = Sched1REctH_local
             GlobalVar.Sched1CircW = Sched1CircW_local
@@ -31,6 +33,8 @@ Partial Public Class formImpostazioniStampa
             GlobalVar.Sched5DistX = Sched5DistX_local
             GlobalVar.Sched5DistY = Sched5DistY_local
             GlobalVar.Sched5Marcatore = Sched5Marcatore_local
+            GlobalVar.Sched5CircColor = Sched5CircColor_local
+            GlobalVar.Sched5RectColor = Sched5RectColor_local
             GlobalVar.Sched5RectW = Sched5RectW_local
             GlobalVar.Sched5RectH = Sched5REctH_local
             GlobalVar.Sched5CircW = Sched5CircW_local
@@ -445,6 +449,7 @@ Partial Public Class formImpostazioniStampa
 
 
     Private Sub buttonAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonAnnulla.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -112,7 +112,7 @@ Partial Public Class formImpostazioniStampa
         If MsgBox("Riportare le impostazioni di stampa ai valori di default?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ' DeleteSubKey throws if the key does not exist, or if it has subkeys of its own. In
             ' either case the defaults are not restored.
-            My.Computer.Registry.CurrentUser.DeleteSubKey("Software\" + My.Application.Info.Title + "\Stampa\")
+            My.Computer.Registry.CurrentUser.DeleteSubKey("Software\" + My.Application.Info.Title + "\Stampa")
             ' The two init calls run only after the key has been deleted.
             initPrintSettings()
             initPrint()
