@@ -1005,7 +1005,7 @@ Module Inizializza
         ElseIf nomefile = filerecente3 Then
             filerecente3 = filerecente4
             filerecente4 = ""
-        Else
+        ElseIf nomefile = filerecente4 Then
             filerecente4 = ""
         End If
 

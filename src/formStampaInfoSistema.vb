@@ -173,7 +173,7 @@ Public Class formStampaInfoSistema
 
         actualY = actualY + 70
         If CheckBoxConcorso.Checked Then
-            e.Graphics.DrawString(tradDirect("Concorso") + " " + formSistemaClassico.TextNumeroConcorso.Text + " " + tradDirect("del") + " " + formSistemaClassico.TextData.Text, fontData, Brushes.SteelBlue, 575, actualY)
+            e.Graphics.DrawString(tradDirect("Concorso") + " " + formSistemaClassico.TextNumeroConcorso.Text + " " + tradDirect("del") + " " + formSistemaClassico.DataSistema.Text, fontData, Brushes.SteelBlue, 575, actualY)
         End If
         actualY = actualY + 25
         e.Graphics.DrawLine(Pens.SteelBlue, 20, actualY, 800, actualY)

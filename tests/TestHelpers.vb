@@ -7,6 +7,16 @@ Imports System.IO
 Public Module TestHelpers
 
     ''' <summary>
+    ''' Shows the main window once, as the program starts it (its Load reads the settings and the
+    ''' archive); any message or dialog of the start is closed with Cancel.
+    ''' </summary>
+    Public Sub MostraMain()
+        If Not My.MyProject.Forms.formMain.Visible Then
+            WithDialogs(Sub() My.MyProject.Forms.formMain.Show(), Answering(DialogResult.Cancel))
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Runs action; every time a modal window opens (MsgBox, ShowDialog) answer is called with
     ''' that window, and should close it (for example by setting DialogResult). The windows seen are
     ''' returned in order, so a test can check what was asked.
@@ -14,13 +24,13 @@ Public Module TestHelpers
     Public Function WithDialogs(ByVal action As Action, ByVal answer As Action(Of Form)) As List(Of Form)
         Dim seen As New List(Of Form)
         Dim known As New HashSet(Of Form)
-        For Each f As Form In Application.OpenForms
+        For Each f As Form In System.Windows.Forms.Application.OpenForms
             known.Add(f)
         Next
         Dim t As New Timer()
         t.Interval = 100
         AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                               For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
                                    If f.Modal AndAlso f.Visible AndAlso Not known.Contains(f) Then
                                        known.Add(f)
                                        seen.Add(f)
