@@ -61,21 +61,6 @@ Public Class formSpoglioColonne
         myCommand.Dispose()
         myConnection.Dispose()
 
-        ' All tier counters start at 0. showLabel writes only the tiers that have at least one
-        ' winning column.
-        lblCinque.Text = CStr(0)
-        lblQuattro.Text = CStr(0)
-        lblTre.Text = CStr(0)
-        lblCinqueUno.Text = CStr(0)
-        lblQuattroUno.Text = CStr(0)
-        lblTreUno.Text = CStr(0)
-        lblDueUno.Text = CStr(0)
-        lblCinqueDue.Text = CStr(0)
-        lblQuattroDue.Text = CStr(0)
-        lblTreDue.Text = CStr(0)
-        lblDueDue.Text = CStr(0)
-        lblUnoDue.Text = CStr(0)
-
         'carico le immagini con le condizioni finali
         If GlobalVar.sistemaCorrente.Somma = True Then
             lblCondSomma.Image = IMMAGINESPOGLIO
@@ -160,6 +145,21 @@ Public Class formSpoglioColonne
         For i = 0 To 5
             aPunti(i) = 0
         Next
+
+        ' Every check starts all tier counters at 0; below only the tiers that have at least one
+        ' winning column are written.
+        lblCinque.Text = CStr(0)
+        lblQuattro.Text = CStr(0)
+        lblTre.Text = CStr(0)
+        lblCinqueUno.Text = CStr(0)
+        lblQuattroUno.Text = CStr(0)
+        lblTreUno.Text = CStr(0)
+        lblDueUno.Text = CStr(0)
+        lblCinqueDue.Text = CStr(0)
+        lblQuattroDue.Text = CStr(0)
+        lblTreDue.Text = CStr(0)
+        lblDueDue.Text = CStr(0)
+        lblUnoDue.Text = CStr(0)
 
         'scorro le colonne
         For i = 0 To GlobalVar.sistemaCorrente.aColRid.Count - 1

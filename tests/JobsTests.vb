@@ -8,6 +8,18 @@ Imports Eurojackpot_3000.GlobalVar
 ''' </summary>
 Public Class JobsTests
 
+    Private Shared ReadOnly Stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "stubs"))
+
+    ''' <summary>
+    ''' A fresh data folder with the archive of stubs/build-archive.py, whose last draw is concorso
+    ''' 40 of 17/05/2024: 5 7 28 46 48 + 5 7.
+    ''' </summary>
+    Private Shared Sub Archivio()
+        folderAppData = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & "/"
+        Dim p = Process.Start(New ProcessStartInfo("python3", """" & Path.Combine(Stubs, "build-archive.py") & """ """ & folderAppData & """") With {.UseShellExecute = False})
+        p.WaitForExit()
+    End Sub
+
     ''' <summary>Calls a form's private handler as its control would.</summary>
     Private Shared Sub Invoca(ByVal f As Form, ByVal nome As String, ByVal sender As Object, ByVal e As EventArgs)
         f.GetType().GetMethod(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {sender, e})
@@ -34,9 +46,23 @@ Public Class JobsTests
                                           End Try
                                           If errore IsNot Nothing Then f.DialogResult = DialogResult.Ignore
                                       End Sub)
-        If errore IsNot Nothing Then Throw New Exception(errore.Message, errore)
+        If errore IsNot Nothing Then Throw New Exception(errore.ToString(), errore)
         Return visti
     End Function
+
+    ''' <summary>The main window as started, then File > New: an empty system in its window.</summary>
+    Private Shared Sub Nuovo()
+        MostraMain()
+        isUpdated = False
+        WithDialogs(Sub() Forms.formMain.menuFile_Nuovo.PerformClick(), Answering(DialogResult.No))
+    End Sub
+
+    ''' <summary>An elaborated system opened as a saved one is (its window, the result menus on).</summary>
+    Private Shared Sub Elaborato(ByVal s As Sistema)
+        MostraMain()
+        sistemaCorrente = s
+        Inizializza.OpenSistema()
+    End Sub
 
     Private Shared Function Scelti(ByVal flags As IEnumerable(Of Boolean)) As List(Of Integer)
         Return Enumerable.Range(0, flags.Count).Where(Function(i) flags(i)).ToList()
@@ -44,7 +70,7 @@ Public Class JobsTests
 
     <Fact>
     Public Sub AggiungiNumeri_FrequentiRitardatariProbabiliCasuali()
-        sistemaCorrente = New Sistema
+        Nuovo()
         For i = 1 To 50
             aFreq(i) = New Freq With {.Numero = CByte(i)}
             aRit(i) = New Rit With {.Numero = CByte(51 - i)}
@@ -77,7 +103,7 @@ Public Class JobsTests
 
     <Fact>
     Public Sub AggiungiEuronumeri_FrequentiRitardatariProbabiliCasuali()
-        sistemaCorrente = New Sistema
+        Nuovo()
         For i = 1 To 8
             aFreqEuro(i) = New FreqEuro With {.Numero = CByte(i)}
             aRitEuro(i) = New RitEuro With {.Numero = CByte(9 - i)}
@@ -108,7 +134,8 @@ Public Class JobsTests
 
     <Fact>
     Public Sub Quote_CostoPerQuota()
-        sistemaCorrente = New Sistema With {.costoSistema = 60}
+        Dim s As New Sistema With {.costoSistema = 60}
+        Elaborato(s)
         Apri(Sub() Forms.formMain.menuSistema_Quote.PerformClick(),
                     Sub(f)
                         Dim fq = DirectCast(f, formQuote)
@@ -124,11 +151,12 @@ Public Class JobsTests
     Public Sub Esporta_FileDiTesto()
         Dim cartella = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(cartella)
-        sistemaCorrente = New Sistema With {.nomeSistema = Path.Combine(cartella, "prova"), .colRid = 1, .Pari = True}
-        For Each i In {3, 17, 42, 44, 50} : sistemaCorrente.aNumeri(i) = True : Next
-        sistemaCorrente.aEuroNumeri(2) = True : sistemaCorrente.aEuroNumeri(5) = True
-        sistemaCorrente.PariAmmessi(2) = True
-        sistemaCorrente.aColRid.Add(New List(Of UInteger) From {3, 17, 42, 44, 50})
+        Dim s As New Sistema With {.nomeSistema = Path.Combine(cartella, "prova"), .colRid = 1, .Pari = True}
+        For Each i In {3, 17, 42, 44, 50} : s.aNumeri(i) = True : Next
+        s.aEuroNumeri(2) = True : s.aEuroNumeri(5) = True
+        s.PariAmmessi(2) = True
+        s.aColRid.Add(New List(Of UInteger) From {3, 17, 42, 44, 50})
+        Elaborato(s)
         Apri(Sub() Forms.formMain.menuSistema_Esporta.PerformClick(),
                     Sub(f)
                         If TypeOf f Is formEsporta Then
@@ -148,10 +176,11 @@ Public Class JobsTests
 
     <Fact>
     Public Sub ColonneSistema_Griglia()
-        sistemaCorrente = New Sistema With {.colRid = 2}
-        sistemaCorrente.aEuroNumeri(2) = True : sistemaCorrente.aEuroNumeri(5) = True
-        sistemaCorrente.aColRid.Add(New List(Of UInteger) From {1, 2, 3, 4, 5})
-        sistemaCorrente.aColRid.Add(New List(Of UInteger) From {6, 7, 8, 9, 10})
+        Dim s As New Sistema With {.colRid = 2}
+        s.aEuroNumeri(2) = True : s.aEuroNumeri(5) = True
+        s.aColRid.Add(New List(Of UInteger) From {1, 2, 3, 4, 5})
+        s.aColRid.Add(New List(Of UInteger) From {6, 7, 8, 9, 10})
+        Elaborato(s)
         Apri(Sub() Forms.formMain.menuVisualizza_ColonneSistema.PerformClick(),
                     Sub(f)
                         Dim g = DirectCast(f, formColonneSistema).DataGridView1
@@ -159,6 +188,67 @@ Public Class JobsTests
                         Assert.Equal("2 - 5", g(2, 1).Value)
                         DirectCast(f, formColonneSistema).OK.PerformClick()
                     End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' An elaborated system with one column per count of hits (5 to 1) on the last draw and euro
+    ''' numbers 1 and 5 (one hit), with the conditions Somma 100-150 and Pari 2.
+    ''' </summary>
+    Private Shared Sub SistemaDaSpogliare()
+        Archivio()
+        Dim s As New Sistema With {.colRid = 5, .Somma = True, .SommaMin = 100, .SommaMax = 150, .Pari = True}
+        s.PariAmmessi(2) = True
+        s.aEuroNumeri(1) = True : s.aEuroNumeri(5) = True
+        For Each c In {({5UI, 7UI, 28UI, 46UI, 48UI}), ({5UI, 7UI, 28UI, 46UI, 1UI}), ({5UI, 7UI, 28UI, 1UI, 2UI}), ({5UI, 7UI, 1UI, 2UI, 3UI}), ({5UI, 1UI, 2UI, 3UI, 4UI})}
+            s.aColRid.Add(c.ToList())
+        Next
+        Elaborato(s)
+    End Sub
+
+    <Fact>
+    Public Sub SpoglioColonne_UltimaEstrazioneVinciteECondizioni()
+        SistemaDaSpogliare()
+        Apri(Sub() Forms.formMain.menuVisualizza_SpoglioColonne.PerformClick(),
+             Sub(f)
+                 Dim fs = DirectCast(f, formSpoglioColonne)
+                 Assert.Equal("5 7 28 46 48 5 7", String.Join(" ", {fs.TextBox1, fs.TextBox2, fs.TextBox3, fs.TextBox4, fs.TextBox5, fs.TextBox6, fs.TextBox7}.Select(Function(t) t.Text)))
+                 Assert.False(fs.ButtonCheckCondizioni.Enabled)
+                 fs.ButtonLast.PerformClick()
+                 Assert.Equal({"1", "1", "1", "1", "0", "0", "0"}, {fs.lblCinqueUno, fs.lblQuattroUno, fs.lblTreUno, fs.lblDueUno, fs.lblCinque, fs.lblCinqueDue, fs.lblUnoDue}.Select(Function(l) l.Text))
+                 ' 449784.3 + 247.3 + 14.7 + 7.6, the quotas of concorso 40
+                 Assert.Equal(Strings.FormatNumber(450053.9, 2, GroupDigits:=TriState.False) & " " & Chr(128), fs.LabelVincita.Text)
+                 fs.TabControl1.SelectedTab = fs.TabPage2
+                 fs.ButtonCheckCondizioni.PerformClick()
+                 Assert.Same(IMMAGINESPOGLIOOK, fs.lblCondSomma.Image) ' 134
+                 Assert.Same(IMMAGINESPOGLIOKO, fs.lblCondPari.Image) ' 3 even numbers
+                 Assert.Same(IMMAGINESPOGLIODIS, fs.lblCondDecine.Image)
+                 fs.OK.PerformClick()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SpoglioColonne_EstrazioneDigitataContaDaZero()
+        SistemaDaSpogliare()
+        Apri(Sub() Forms.formMain.menuVisualizza_SpoglioColonne.PerformClick(),
+             Sub(f)
+                 Dim fs = DirectCast(f, formSpoglioColonne)
+                 fs.ButtonLast.PerformClick()
+                 Dim digitati = {fs.TextBoxM1, fs.TextBoxM2, fs.TextBoxM3, fs.TextBoxM4, fs.TextBoxM5, fs.TextBoxM6, fs.TextBoxM7}
+                 Dim numeri = {"1", "2", "3", "4", "50", "1", "5"}
+                 For i = 0 To 6 : digitati(i).Text = numeri(i) : Next
+                 fs.ButtonManual.PerformClick()
+                 ' the columns hit 0 to 4 numbers and both euro numbers hit; the 5+1 to 2+1 counts of the
+                 ' last draw are gone
+                 Assert.Equal({"0", "0", "0", "0", "1", "1", "1", "1"}, {fs.lblCinqueUno, fs.lblQuattroUno, fs.lblTreUno, fs.lblDueUno, fs.lblQuattroDue, fs.lblTreDue, fs.lblDueDue, fs.lblUnoDue}.Select(Function(l) l.Text))
+                 Assert.Equal("", fs.LabelVincita.Text)
+                 ' a repeated number and an out-of-range one are refused
+                 For Each sbagliati In {({"1", "2", "3", "4", "1", "1", "5"}), ({"1", "2", "3", "4", "51", "1", "5"})}
+                     For i = 0 To 6 : digitati(i).Text = sbagliati(i) : Next
+                     Dim avvisi = WithDialogs(Sub() fs.ButtonManual.PerformClick(), Answering(DialogResult.OK))
+                     Assert.Contains("Inserire numeri validi", TextOf(avvisi.Single()))
+                 Next
+                 fs.OK.PerformClick()
+             End Sub)
     End Sub
 
 End Class
