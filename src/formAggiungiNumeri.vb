@@ -3,15 +3,14 @@ Public Class formAggiungiNumeri
     Private Sub AggiungiNumeri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim x As Integer
 
-        ' The 4 added rows plus the grid's new-row entry give the five rows, 0 to 4, that the loop
-        ' below fills.
-        Me.DataGridViewNC.Rows.Add(4)
+        ' Five rows, 0 to 4, that the loop below fills (a read-only grid shows no new-row entry).
+        Me.DataGridViewNC.Rows.Add(5)
         Me.DataGridViewNC.ForeColor = Color.Gray
-        Me.DataGridViewNF.Rows.Add(4)
+        Me.DataGridViewNF.Rows.Add(5)
         Me.DataGridViewNF.ForeColor = Color.Green
-        Me.DataGridViewNR.Rows.Add(4)
+        Me.DataGridViewNR.Rows.Add(5)
         Me.DataGridViewNR.ForeColor = Color.Red
-        Me.DataGridViewNP.Rows.Add(4)
+        Me.DataGridViewNP.Rows.Add(5)
         Me.DataGridViewNP.ForeColor = Color.Blue
 
         x = 1

@@ -79,6 +79,8 @@ Public Class JobsTests
         Apri(Sub() Forms.formMain.menuSistema_AggiungiNumeri.PerformClick(),
                     Sub(f)
                         Dim fa = DirectCast(f, formAggiungiNumeri)
+                        Assert.Equal(50, fa.DataGridViewNF(9, 4).Value)
+                        Assert.False(fa.DataGridViewNF.Rows(4).IsNewRow)
                         fa.CheckBox1.Checked = False
                         DoppioClic(fa, fa.DataGridViewNF, 5, 10)
                         Assert.Equal({1, 2, 3, 4, 5}, Scelti(sistemaCorrente.aNumeri))
