@@ -13,6 +13,8 @@ Module Inizializza
     Sub Impostazioni()
         'Stringa Query connessione al database
         queryString = "SELECT * FROM Estrazioni ORDER BY Concorso DESC, Data DESC"
+        ' |DataDirectory| in My.Settings.archivioeurojackpotConnectionString names the data folder.
+        AppDomain.CurrentDomain.SetData("DataDirectory", folderAppData)
 
         Dim registryKey As Microsoft.Win32.RegistryKey
         Dim registrySuccess As Microsoft.Win32.RegistryKey
