@@ -14,6 +14,8 @@ Module GlobalVar
     Public usr As String
     Public pwd As String
     Public mail As String
+    ' indirizzo dell'archivio concorsi (formAggiornaArchivio.file)
+    Public urlArchivio As String
 
     Public costoColonna As Single
     Public numeroQuote As Single

@@ -90,6 +90,11 @@ Module Inizializza
         mail = My.Computer.Registry.GetValue(keyName, "mail", "")
         My.Computer.Registry.SetValue(keyName, "mail", mail)
 
+        urlArchivio = My.Computer.Registry.GetValue(keyName, "urlArchivio", "http://www.archive-host.example/downloads/archivio.zip")
+        My.Computer.Registry.SetValue(keyName, "urlArchivio", urlArchivio)
+        formMain.SourceFile = My.Computer.Registry.GetValue(keyName, "urlRelease", "http://www.lotterysoftware.example/release.txt")
+        My.Computer.Registry.SetValue(keyName, "urlRelease", formMain.SourceFile)
+
         initPrintSettings()
     End Sub
 

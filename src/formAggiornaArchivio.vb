@@ -1,7 +1,7 @@
 Imports System.Net
 
 Public Class formAggiornaArchivio
-    Public file As String = "http://www.archive-host.example/downloads/archivio.zip"
+    Public file As String = GlobalVar.urlArchivio
     Public DestinationFile As String = GlobalVar.folderAppData & GlobalVar.ArchivioZip
     Private wc As WebClient
 
@@ -11,11 +11,14 @@ Public Class formAggiornaArchivio
     End Sub
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        'Estrarre il nuovo archivio e re-inizializzare il grid
-        formArchivio.ColonneTableAdapter.Fill(formArchivio.archivioEurojackpotDataSet.Estrazioni)
-        formArchivio.txtPos.Text = "1"
-        formArchivio.lblCount.Text = "di " & formArchivio.colonneBindingSource.Count
-        Inizializza.ColonneVincenti()
+        'Estrarre il nuovo archivio e re-inizializzare il grid (solo se c'è un archivio: dopo un
+        'download fallito non c'è niente da leggere)
+        If checkDb() Then
+            formArchivio.ColonneTableAdapter.Fill(formArchivio.archivioEurojackpotDataSet.Estrazioni)
+            formArchivio.txtPos.Text = "1"
+            formArchivio.lblCount.Text = "di " & formArchivio.colonneBindingSource.Count
+            Inizializza.ColonneVincenti()
+        End If
 
 
         Me.Dispose()
@@ -41,6 +44,8 @@ Public Class formAggiornaArchivio
         If e.Cancelled Then
         ElseIf Not e.Error Is Nothing Then
             MsgBox(Traduci.tradDirect("ATTENZIONE: aggiornamento archivio terminato con errori."))
+            ' WebClient leaves the file it had begun, which checkDb could not open.
+            IO.File.Delete(DestinationFile)
         Else
             MsgBox(Traduci.tradDirect("Aggiornamento archivio terminato con successo"))
             'Inizializza il DATAGRID del main

@@ -46,6 +46,7 @@ Public Class formMain
         Inizializza.Impostazioni()
         Inizializza.ColonneVincenti()
         Inizializza.disabilitaControlli("I")
+        Timer1.Start()
 
         ' If more than one .ejk3000 file is passed, the last one wins. The extension check is
         ' case-sensitive, so ".EJK3000" is not picked up.

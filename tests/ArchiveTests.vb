@@ -4,7 +4,8 @@ Imports Eurojackpot_3000.GlobalVar
 
 ''' <summary>
 ''' The draw archive: read at start, downloaded from the archive server stand-in, browsed in
-''' formArchivio, and the release check. The archive is built by stubs/build-archive.py.
+''' formArchivio, and the release check. The archive is built by stubs/build-archive.py and served
+''' by stubs/archive-server.
 ''' </summary>
 Public Class ArchiveTests
 
@@ -20,11 +21,76 @@ Public Class ArchiveTests
     End Sub
 
     ''' <summary>Runs stubs/build-archive.py into folder (archivioeurojackpot.mdb, archivio.zip, release.txt).</summary>
-    Private Shared Sub BuildArchive(ByVal folder As String, Optional ByVal args As String = "")
-        Dim p = Process.Start(New ProcessStartInfo("python3", """" & Path.Combine(Stubs, "build-archive.py") & """ """ & folder & """ " & args) With {.UseShellExecute = False})
+    Private Shared Sub BuildArchive(ByVal folder As String)
+        Dim p = Process.Start(New ProcessStartInfo("python3", """" & Path.Combine(Stubs, "build-archive.py") & """ """ & folder & """") With {.UseShellExecute = False})
         p.WaitForExit()
         Assert.Equal(0, p.ExitCode)
     End Sub
+
+    ''' <summary>A free port on 127.0.0.1 (nothing listens on it once this returns).</summary>
+    Private Shared Function FreePort() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Return port
+    End Function
+
+    ''' <summary>Starts stubs/archive-server on a free port, runs action with its address, stops it.</summary>
+    Private Shared Sub WithServer(ByVal action As Action(Of String))
+        Dim port = FreePort()
+        Dim server = Process.Start(New ProcessStartInfo(Path.Combine(Stubs, "archive-server"), CStr(port)) With {.UseShellExecute = False, .RedirectStandardError = True})
+        Try
+            WaitFor(Function()
+                        Try
+                            Using c As New Net.Sockets.TcpClient("127.0.0.1", port)
+                            End Using
+                            Return True
+                        Catch ex As Net.Sockets.SocketException
+                            Return False
+                        End Try
+                    End Function)
+            action("http://127.0.0.1:" & port & "/")
+        Finally
+            server.Kill()
+            server.WaitForExit()
+        End Try
+    End Sub
+
+    ''' <summary>Lets the message loop run until condition holds (at most 20 seconds).</summary>
+    Private Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim t = Stopwatch.StartNew()
+        While Not condition() AndAlso t.ElapsedMilliseconds < 20000
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.True(condition())
+    End Sub
+
+    ''' <summary>
+    ''' Points the archive address at url (the registry setting Impostazioni reads) and runs a
+    ''' download in a fresh formAggiornaArchivio: Download, wait for its message, then OK. Returns
+    ''' the message text; progress is the progress bar's value over its maximum.
+    ''' </summary>
+    Private Shared Function Download(ByVal url As String, Optional ByRef progress As String = "") As String
+        My.Computer.Registry.SetValue(keyName, "urlArchivio", url)
+        Inizializza.Impostazioni()
+        Forms.formAggiornaArchivio = Nothing
+        Dim f = Forms.formAggiornaArchivio
+        Dim message As String = Nothing, bar As String = ""
+        WithDialogs(Sub()
+                        f.Show()
+                        f.btnDownload.PerformClick()
+                        WaitFor(Function() message IsNot Nothing)
+                        bar = f.ProgressBar1.Value & "/" & f.ProgressBar1.Maximum
+                        f.OK.PerformClick()
+                    End Sub, Sub(box)
+                                 message = TextOf(box)
+                                 box.DialogResult = DialogResult.OK
+                             End Sub)
+        progress = bar
+        Return message
+    End Function
 
     <Fact>
     Public Sub StartReadsTheArchiveIntoTheStatistics()
@@ -39,6 +105,56 @@ Public Class ArchiveTests
         ' 7 is drawn 17 times, 21 16 times: the most frequent numbers.
         Assert.Equal(7, CInt(aFreq(1).Numero))
         Assert.Equal(21, CInt(aFreq(2).Numero))
+    End Sub
+
+    <Fact>
+    Public Sub DownloadFetchesTheArchiveAndComputesTheStatistics()
+        NumeroColonne = 0
+        Dim progress As String = ""
+        WithServer(Sub(url) Assert.Contains("terminato con successo", Download(url & "archivio.zip", progress)))
+        Assert.Matches("^([1-9]\d*)/\1$", progress)
+        Assert.Equal(40, NumeroColonne)
+        Assert.Equal(7, CInt(aFreq(1).Numero))
+        Assert.Equal("di 40", Forms.formArchivio.lblCount.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DownloadWhereNothingListensShowsTheErrorAndLeavesNoArchive()
+        Assert.Contains("terminato con errori", Download("http://127.0.0.1:" & FreePort() & "/archivio.zip"))
+        Assert.False(Utility.checkDb())
+    End Sub
+
+    <Fact>
+    Public Sub ArchivioConcorsiShowsEveryDraw()
+        BuildArchive(folderAppData)
+        Inizializza.Impostazioni()
+        Dim rows, first As Integer
+        Dim pos As String = "", count As String = ""
+        WithDialogs(Sub() Forms.formMain.menuVisualizza_Archivio.PerformClick(),
+                    Sub(f)
+                        Dim a = DirectCast(f, formArchivio)
+                        rows = a.DataGridView1.Rows.Count
+                        first = a.DataGridView1.Rows(0).Cells("Concorso").Value
+                        pos = a.txtPos.Text
+                        count = a.lblCount.Text
+                        a.OK.PerformClick()
+                    End Sub)
+        Assert.Equal(40, rows)
+        Assert.Equal(40, first)
+        Assert.Equal("1", pos)
+        Assert.Equal("di 40", count)
+    End Sub
+
+    <Fact>
+    Public Sub ReleaseCheckShowsTheNewVersionInThePopup()
+        WithServer(Sub(url)
+                       My.Computer.Registry.SetValue(keyName, "urlRelease", url & "release.txt")
+                       Inizializza.Impostazioni()
+                       GetType(formMain).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.formMain, {Nothing, EventArgs.Empty})
+                       WaitFor(Function() Forms.formPopup.Visible)
+                   End Sub)
+        Assert.Equal("E' disponibile Eurojackpot 3000 versione 1.3.0.0", Forms.formPopup.Label2.Text)
+        Forms.formPopup.Close()
     End Sub
 
 End Class

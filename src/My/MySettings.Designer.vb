@@ -44,7 +44,7 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)> _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\archivioeurojackpot.mdb;Persist Security Info=False")> _
         Public ReadOnly Property archivioeurojackpotConnectionString() As String
             Get
                 Return CType(Me("archivioeurojackpotConnectionString"), String)
