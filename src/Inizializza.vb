@@ -90,10 +90,10 @@ Module Inizializza
         mail = My.Computer.Registry.GetValue(keyName, "mail", "")
         My.Computer.Registry.SetValue(keyName, "mail", mail)
 
-        urlArchivio = My.Computer.Registry.GetValue(keyName, "urlArchivio", "http://www.archive-host.example/downloads/archivio.zip")
-        My.Computer.Registry.SetValue(keyName, "urlArchivio", urlArchivio)
-        formMain.SourceFile = My.Computer.Registry.GetValue(keyName, "urlRelease", "http://www.lotterysoftware.example/release.txt")
-        My.Computer.Registry.SetValue(keyName, "urlRelease", formMain.SourceFile)
+        urlArchivio = My.Computer.Registry.GetValue(keyName, "archivio", "http://www.archive-host.example/downloads/archivio.zip")
+        My.Computer.Registry.SetValue(keyName, "archivio", urlArchivio)
+        formMain.SourceFile = My.Computer.Registry.GetValue(keyName, "release", "http://www.lotterysoftware.example/release.txt")
+        My.Computer.Registry.SetValue(keyName, "release", formMain.SourceFile)
 
         initPrintSettings()
     End Sub

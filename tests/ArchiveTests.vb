@@ -73,7 +73,7 @@ Public Class ArchiveTests
     ''' the message text; progress is the progress bar's value over its maximum.
     ''' </summary>
     Private Shared Function Download(ByVal url As String, Optional ByRef progress As String = "") As String
-        My.Computer.Registry.SetValue(keyName, "urlArchivio", url)
+        My.Computer.Registry.SetValue(keyName, "archivio", url)
         Inizializza.Impostazioni()
         Forms.formAggiornaArchivio = Nothing
         Dim f = Forms.formAggiornaArchivio
@@ -148,7 +148,7 @@ Public Class ArchiveTests
     <Fact>
     Public Sub ReleaseCheckShowsTheNewVersionInThePopup()
         WithServer(Sub(url)
-                       My.Computer.Registry.SetValue(keyName, "urlRelease", url & "release.txt")
+                       My.Computer.Registry.SetValue(keyName, "release", url & "release.txt")
                        Inizializza.Impostazioni()
                        GetType(formMain).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.formMain, {Nothing, EventArgs.Empty})
                        WaitFor(Function() Forms.formPopup.Visible)
