@@ -8,7 +8,7 @@ import csv, os, sqlite3, sys, zipfile
 
 out = sys.argv[1]
 version = sys.argv[2] if len(sys.argv) > 2 else "1.3.0.0"
-text = sys.argv[3] if len(sys.argv) > 3 else "E' disponibile Eurojackpot 3000 versione " + version
+text = sys.argv[3] if len(sys.argv) > 3 else "Nuova versione " + version + " disponibile"
 here = os.path.dirname(os.path.abspath(__file__))
 
 with open(os.path.join(here, "estrazioni.csv")) as f:

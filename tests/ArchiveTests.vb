@@ -153,7 +153,7 @@ Public Class ArchiveTests
                        GetType(formMain).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.formMain, {Nothing, EventArgs.Empty})
                        WaitFor(Function() Forms.formPopup.Visible)
                    End Sub)
-        Assert.Equal("E' disponibile Eurojackpot 3000 versione 1.3.0.0", Forms.formPopup.Label2.Text)
+        Assert.Equal("Nuova versione 1.3.0.0 disponibile", Forms.formPopup.Label2.Text)
         Forms.formPopup.Close()
     End Sub
 
