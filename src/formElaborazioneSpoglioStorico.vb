@@ -126,7 +126,6 @@ Public Class formElaborazioneSpoglioStorico
                     ' Each result maps to category 0 to 12. For example, 3+0 goes to 3, 2+1 to 1
                     ' and 5+2 to 12, while 0, 1+0, 2+0 and 1+1 all fall in 0.
                     SoglioStoricoChart(0) += 1
-                    Exit For
                 End If
                 If euronumeriCorrettiColonna = 0 Then
                     If numeriCorrettiColonna = 1 Then
@@ -144,7 +143,6 @@ Public Class formElaborazioneSpoglioStorico
                     If numeriCorrettiColonna = 5 Then
                         SoglioStoricoChart(10) += 1
                     End If
-                    Exit For
                 ElseIf euronumeriCorrettiColonna = 1 Then
                     If numeriCorrettiColonna = 1 Then
                         SoglioStoricoChart(0) += 1
@@ -161,7 +159,6 @@ Public Class formElaborazioneSpoglioStorico
                     If numeriCorrettiColonna = 5 Then
                         SoglioStoricoChart(11) += 1
                     End If
-                    Exit For
                 ElseIf euronumeriCorrettiColonna = 2 Then
                     If numeriCorrettiColonna = 1 Then
                         SoglioStoricoChart(2) += 1
@@ -178,7 +175,6 @@ Public Class formElaborazioneSpoglioStorico
                     If numeriCorrettiColonna = 5 Then
                         SoglioStoricoChart(12) += 1
                     End If
-                    Exit For
                 End If
 
             Next

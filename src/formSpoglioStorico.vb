@@ -27,7 +27,7 @@ Public Class formSpoglioStorico
         Chart1.Titles(0).ForeColor = Color.SteelBlue
         Chart1.Titles(0).Text = ""
         'assegna i totali
-        totaleRecord = GlobalVar.sistemaCorrente.colRid
+        totaleRecord = CDbl(GlobalVar.sistemaCorrente.colRid) * GlobalVar.NumeroColonne
         Carica()
     End Sub
     Public Sub Carica()

@@ -149,6 +149,7 @@ Partial Class formStatistiche
         '
         'DataGridViewFreqRit
         '
+        Me.DataGridViewFreqRit.AllowUserToAddRows = False
         Me.DataGridViewFreqRit.AllowUserToResizeColumns = False
         Me.DataGridViewFreqRit.AllowUserToResizeRows = False
         Me.DataGridViewFreqRit.BackgroundColor = System.Drawing.Color.White
@@ -417,6 +418,7 @@ Partial Class formStatistiche
         Me.TabControl1.Controls.Add(Me.TabPageCadenze)
         Me.TabControl1.Controls.Add(Me.TabPageFrequenti)
         Me.TabControl1.Controls.Add(Me.TabPageRitardo)
+        Me.TabControl1.DrawMode = System.Windows.Forms.TabDrawMode.OwnerDrawFixed
         Me.TabControl1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TabControl1.ItemSize = New System.Drawing.Size(47, 25)
         Me.TabControl1.Location = New System.Drawing.Point(11, 60)

@@ -242,7 +242,7 @@ Public Class formStatistiche
                 Me.Chart1.Visible = False
                 Me.Panel2.Enabled = False
                 Me.DataGridViewFreqRit.Rows.Clear()
-                Me.DataGridViewFreqRit.Rows.Add(9)
+                Me.DataGridViewFreqRit.Rows.Add(10)
                 Me.DataGridViewFreqRit.ForeColor = Color.Gray
                 Dim contaLabel As Integer = 1
                 ' contaLabel and contaRiga advance in step, so each count row sits under its
@@ -279,7 +279,7 @@ Public Class formStatistiche
                 Me.Chart1.Visible = False
                 Me.Panel2.Enabled = False
                 Me.DataGridViewFreqRit.Rows.Clear()
-                Me.DataGridViewFreqRit.Rows.Add(9)
+                Me.DataGridViewFreqRit.Rows.Add(10)
                 Me.DataGridViewFreqRit.ForeColor = Color.Gray
                 Dim contaLabel As Integer = 1
                 ' Same layout as Frequenti, filled from aRit entries 1 to 50.

@@ -171,6 +171,77 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Series As New NamedList(Of Series)
         Public ReadOnly Property Titles As New NamedList(Of Title)
 
+        ''' <summary>The first colour of the EarthTones palette, for points without their own.</summary>
+        Private Shared ReadOnly ColoreSerie As Color = Color.FromArgb(255, 128, 0)
+
+        Public Sub New()
+            BackColor = Color.White
+            SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
+        End Sub
+
+        ''' <summary>
+        ''' Draws the background, the titles on top, the legend's custom items on the right and the
+        ''' first series as bars, each with its X label below and its value above.
+        ''' </summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            Dim g As Graphics = e.Graphics
+            Dim r As Rectangle = ClientRectangle
+            If r.Width < 2 OrElse r.Height < 2 Then Return
+            If BackGradientStyle = GradientStyle.TopBottom Then
+                Using b As New Drawing2D.LinearGradientBrush(r, BackColor, BackSecondaryColor, Drawing2D.LinearGradientMode.Vertical)
+                    g.FillRectangle(b, r)
+                End Using
+            Else
+                g.Clear(BackColor)
+            End If
+            Dim alto As Integer = 5
+            Dim centro As New StringFormat() With {.Alignment = StringAlignment.Center}
+            For Each t As Title In Titles
+                If t.Text <> "" Then
+                    Dim h As Integer = CInt(g.MeasureString(t.Text, t.Font).Height)
+                    Using b As New SolidBrush(t.ForeColor)
+                        g.DrawString(t.Text, t.Font, b, New RectangleF(0, alto, r.Width, h), centro)
+                    End Using
+                    alto += h
+                End If
+            Next
+            Dim destra As Integer = r.Width - 5
+            For Each l As Legend In Legends
+                Dim righe As New List(Of String)
+                For Each item As LegendItem In l.CustomItems
+                    righe.Add(String.Join(" ", item.Cells.Select(Function(c) c.Text)))
+                Next
+                If righe.Count = 0 Then Continue For
+                Dim riga As Integer = l.Font.Height + 2
+                Dim y As Integer = Math.Max(alto, (r.Height - riga * righe.Count) \ 2)
+                destra -= CInt(righe.Max(Function(t) g.MeasureString(t, l.Font).Width)) + 5
+                Using b As New SolidBrush(l.ForeColor)
+                    For Each t As String In righe
+                        g.DrawString(t, l.Font, b, destra, y)
+                        y += riga
+                    Next
+                End Using
+            Next
+            If Series.Count = 0 OrElse Series(0).Points.Count = 0 Then Return
+            Dim punti As DataPointCollection = Series(0).Points
+            Dim testo As Integer = Font.Height + 2
+            Dim area As New Rectangle(10, alto + testo, destra - 20, r.Height - alto - 2 * testo - 10)
+            If area.Width < 2 OrElse area.Height < 2 Then Return
+            g.DrawLine(Pens.Gray, area.Left, area.Bottom, area.Right, area.Bottom)
+            Dim massimo As Double = Math.Max(1, punti.FindMaxByValue().YValue)
+            Dim passo As Single = CSng(area.Width / punti.Count)
+            For i As Integer = 0 To punti.Count - 1
+                Dim p As DataPoint = punti(i)
+                Dim h As Single = CSng(area.Height * p.YValue / massimo)
+                Dim x As Single = area.Left + i * passo
+                Using b As New SolidBrush(If(p.Color.IsEmpty, ColoreSerie, p.Color))
+                    g.FillRectangle(b, x + passo * 0.2F, area.Bottom - h, passo * 0.6F, h)
+                End Using
+                g.DrawString(p.AxisLabel, Font, Brushes.Black, New RectangleF(x, area.Bottom + 2, passo, testo), centro)
+                g.DrawString(p.YValue.ToString(), Font, Brushes.Black, New RectangleF(x, area.Bottom - h - testo, passo, testo), centro)
+            Next
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
