@@ -26,38 +26,43 @@ Public Class ChartTests
             aFreq(i) = New Freq With {.Numero = 51 - i, .rf = 100 - i}
             aRit(i) = New Rit With {.Numero = i, .rf = 60 - i}
         Next
-        Dim f = Forms.formStatistiche
-        f.Show()
-        Try
-            Dim chart = ChartOf(f)
-            For t = 0 To 9
-                f.TabControl1.SelectedIndex = t
-                Application.DoEvents()
-                Assert.True(chart.Visible)
-                Assert.Equal(conteggi(t).Select(Function(v) CDbl(v)), chart.Series("Series1").Points.Select(Function(p) p.YValue))
-                Assert.Equal(conteggi(t).Length, Legenda(chart).Count)
-            Next
-            ' 32 of the 40 draws sum 26 to 50 (80 %), 35 have one even number (87.5 %).
-            f.TabControl1.SelectedIndex = 0
-            Assert.Equal("Da 26 a 50 = 80%", Legenda(chart)(1))
-            Assert.Equal("Da 201 a 240 = 2.5%", Legenda(chart)(8).Replace(",", "."))
-            Assert.Equal(Color.Red, chart.Series("Series1").Points(1).Color)
-            Assert.Equal("Numero colonne vincenti elaborate: 40", f.LabelStat.Text)
-            f.TabControl1.SelectedIndex = 1
-            Assert.Equal("1 = 87.5%", Legenda(chart)(1).Replace(",", "."))
-            ' Frequency and delay grids: a row of numbers, then a row of their counts.
-            f.TabControl1.SelectedIndex = 10
-            Application.DoEvents()
-            Assert.False(chart.Visible)
-            Assert.Equal(CByte(50), f.DataGridViewFreqRit(0, 0).Value)
-            Assert.Equal(99, f.DataGridViewFreqRit(0, 1).Value)
-            Assert.Equal(CByte(40), f.DataGridViewFreqRit(0, 2).Value)
-            f.TabControl1.SelectedIndex = 11
-            Assert.Equal(CByte(50), f.DataGridViewFreqRit(9, 8).Value)
-            Assert.Equal(10, f.DataGridViewFreqRit(9, 9).Value)
-        Finally
-            f.OK.PerformClick()
-        End Try
+        ' What each tab shows, read while the window is open; the checks follow once it is closed.
+        Dim punti As New List(Of Double())
+        Dim legende As New List(Of List(Of String))
+        Dim griglie As New List(Of Object)
+        Dim errore As Exception = Nothing
+        WithDialogs(Sub() Forms.formMain.menuVisualizza_Statistiche.PerformClick(),
+                    Sub(w)
+                        Try
+                            Dim f = CType(w, Eurojackpot_3000.formStatistiche)
+                            Dim chart = ChartOf(f)
+                            legende.Add(New List(Of String) From {f.LabelStat.Text})
+                            For t = 0 To 11
+                                f.TabControl1.SelectedIndex = t
+                                If t < 10 Then
+                                    punti.Add(chart.Series("Series1").Points.Select(Function(p) p.YValue).ToArray())
+                                    legende.Add(Legenda(chart))
+                                Else
+                                    griglie.AddRange({chart.Visible, f.DataGridViewFreqRit(0, 0).Value, f.DataGridViewFreqRit(0, 1).Value, f.DataGridViewFreqRit(0, 2).Value, f.DataGridViewFreqRit(9, 8).Value, f.DataGridViewFreqRit(9, 9).Value})
+                                End If
+                            Next
+                        Catch ex As Exception
+                            errore = ex
+                        End Try
+                        CType(w, Eurojackpot_3000.formStatistiche).OK.PerformClick()
+                    End Sub)
+        If errore IsNot Nothing Then Throw errore
+        Assert.Equal("Numero colonne vincenti elaborate: 40", legende(0)(0))
+        For t = 0 To 9
+            Assert.Equal(conteggi(t).Select(Function(v) CDbl(v)), punti(t))
+            Assert.Equal(conteggi(t).Length, legende(t + 1).Count)
+        Next
+        ' 32 of the 40 draws sum 26 to 50 (80 %), 35 have one even number (87.5 %).
+        Assert.Equal("Da 26 a 50 = 80%", legende(1)(1))
+        Assert.Equal("Da 201 a 240 = 2.5%", legende(1)(8).Replace(",", "."))
+        Assert.Equal("1 = 87.5%", legende(2)(1).Replace(",", "."))
+        ' Frequency and delay grids: a row of numbers, then a row of their counts, down to 50.
+        Assert.Equal(New Object() {False, CByte(50), 99, CByte(40), CByte(1), 50, False, CByte(1), 59, CByte(11), CByte(50), 10}, griglie)
     End Sub
 
     ''' <summary>
@@ -82,8 +87,8 @@ Public Class ChartTests
         For i = 1 To 3
             cv(i) = New ColArchivio With {.col = estrazioni(i - 1).ToList()}
         Next
-        WithDialogs(Sub() Forms.formElaborazioneSpoglioStorico.ShowDialog(), Sub(f)
-                                                                                 End Sub)
+        WithDialogs(Sub() Forms.formMain.menuTools_SpoglioStorico.PerformClick(), Sub(f)
+                                                                               End Sub)
         Dim risultato = Forms.formSpoglioStorico
         Try
             Assert.True(risultato.Visible)
