@@ -180,8 +180,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         ''' <summary>
-        ''' Draws the background, the titles on top, the legend's custom items on the right and the
-        ''' first series as bars, each with its X label below and its value above.
+        ''' Draws the background, the titles on top, the legend's custom items at the top right and
+        ''' the first series as bars, each with its X label below and its value above.
         ''' </summary>
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             Dim g As Graphics = e.Graphics
@@ -213,7 +213,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Next
                 If righe.Count = 0 Then Continue For
                 Dim riga As Integer = l.Font.Height + 2
-                Dim y As Integer = Math.Max(alto, (r.Height - riga * righe.Count) \ 2)
+                Dim y As Integer = alto
                 destra -= CInt(righe.Max(Function(t) g.MeasureString(t, l.Font).Width)) + 5
                 Using b As New SolidBrush(l.ForeColor)
                     For Each t As String In righe

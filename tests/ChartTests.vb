@@ -87,6 +87,8 @@ Public Class ChartTests
         For i = 1 To 3
             cv(i) = New ColArchivio With {.col = estrazioni(i - 1).ToList()}
         Next
+        ' The menu item is enabled once the system is elaborated.
+        Eurojackpot_3000.Inizializza.abilitaControlli("A")
         WithDialogs(Sub() Forms.formMain.menuTools_SpoglioStorico.PerformClick(), Sub(f)
                                                                                End Sub)
         Dim risultato = Forms.formSpoglioStorico
