@@ -1,6 +1,7 @@
 ' STAND-IN: a plain replacement for the chart control of System.Windows.Forms.DataVisualization,
 ' whose Mono assembly is an empty shell. Compiled into the program off Windows only. It holds just
-' the members that formStatistiche and formSpoglioStorico (and their designers) use.
+' the members that formStatistiche and formSpoglioStorico (and their designers) use, and draws the
+' series as bars with their X labels and values, the title and the legend's custom items' text.
 Imports System.ComponentModel
 
 Namespace Global.System.Windows.Forms.DataVisualization.Charting
