@@ -60,6 +60,7 @@ Public Class JobsTests
     ''' <summary>An elaborated system opened as a saved one is (its window, the result menus on).</summary>
     Private Shared Sub Elaborato(ByVal s As Sistema)
         MostraMain()
+        isUpdated = False
         sistemaCorrente = s
         Inizializza.OpenSistema()
     End Sub
