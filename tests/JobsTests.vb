@@ -20,16 +20,14 @@ Public Class JobsTests
         p.WaitForExit()
     End Sub
 
-    ''' <summary>Calls a form's private handler as its control would.</summary>
-    Private Shared Sub Invoca(ByVal f As Form, ByVal nome As String, ByVal sender As Object, ByVal e As EventArgs)
-        f.GetType().GetMethod(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {sender, e})
-    End Sub
-
-    ''' <summary>Double-clicks the cell of grid holding the count conta.</summary>
-    Private Shared Sub DoppioClic(ByVal f As Form, ByVal griglia As DataGridView, ByVal conta As Integer, ByVal colonne As Integer)
+    ''' <summary>
+    ''' Double-clicks the cell of grid holding the count conta: the grid's CellDoubleClick, as Mono's
+    ''' grid raises it for a double-click on a cell.
+    ''' </summary>
+    Private Shared Sub DoppioClic(ByVal griglia As DataGridView, ByVal conta As Integer, ByVal colonne As Integer)
         Dim c = (conta - 1) Mod colonne, r = (conta - 1) \ colonne
         griglia.CurrentCell = griglia(c, r)
-        Invoca(f, griglia.Name & "_CellContentDoubleClick", griglia, New DataGridViewCellEventArgs(c, r))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {New DataGridViewCellEventArgs(c, r)})
     End Sub
 
     ''' <summary>
@@ -83,21 +81,21 @@ Public Class JobsTests
                         Assert.Equal(50, fa.DataGridViewNF(9, 4).Value)
                         Assert.False(fa.DataGridViewNF.Rows(4).IsNewRow)
                         fa.CheckBox1.Checked = False
-                        DoppioClic(fa, fa.DataGridViewNF, 5, 10)
+                        DoppioClic(fa.DataGridViewNF, 5, 10)
                         Assert.Equal({1, 2, 3, 4, 5}, Scelti(sistemaCorrente.aNumeri))
                         fa.CheckBox1.Checked = True
-                        DoppioClic(fa, fa.DataGridViewNR, 3, 10)
+                        DoppioClic(fa.DataGridViewNR, 3, 10)
                         Assert.Equal({1, 2, 3, 4, 5, 48, 49, 50}, Scelti(sistemaCorrente.aNumeri))
                         fa.CheckBox1.Checked = False
-                        DoppioClic(fa, fa.DataGridViewNP, 10, 10)
+                        DoppioClic(fa.DataGridViewNP, 10, 10)
                         Assert.Equal(Enumerable.Range(11, 10), Scelti(sistemaCorrente.aNumeri))
                         fa.CheckBox1.Checked = True
-                        DoppioClic(fa, fa.DataGridViewNC, 20, 10)
+                        DoppioClic(fa.DataGridViewNC, 20, 10)
                         Assert.Equal(30, Scelti(sistemaCorrente.aNumeri).Count)
                         Assert.Equal(30, sistemaCorrente.n)
                         Assert.Subset(New HashSet(Of Integer)(Scelti(sistemaCorrente.aNumeri)), New HashSet(Of Integer)(Enumerable.Range(11, 10)))
                         fa.CheckBox1.Checked = False
-                        DoppioClic(fa, fa.DataGridViewNC, 7, 10)
+                        DoppioClic(fa.DataGridViewNC, 7, 10)
                         Assert.Equal(7, Scelti(sistemaCorrente.aNumeri).Count)
                         fa.Ok.PerformClick()
                     End Sub)
@@ -116,20 +114,20 @@ Public Class JobsTests
                     Sub(f)
                         Dim fa = DirectCast(f, formAggiungiEuronumeri)
                         fa.CheckBox1.Checked = False
-                        DoppioClic(fa, fa.DataGridViewNF, 2, 4)
+                        DoppioClic(fa.DataGridViewNF, 2, 4)
                         Assert.Equal({1, 2}, Scelti(sistemaCorrente.aEuroNumeri))
                         fa.CheckBox1.Checked = True
-                        DoppioClic(fa, fa.DataGridViewNR, 2, 4)
+                        DoppioClic(fa.DataGridViewNR, 2, 4)
                         Assert.Equal({1, 2, 7, 8}, Scelti(sistemaCorrente.aEuroNumeri))
                         fa.CheckBox1.Checked = False
-                        DoppioClic(fa, fa.DataGridViewNP, 3, 4)
+                        DoppioClic(fa.DataGridViewNP, 3, 4)
                         Assert.Equal({2, 3, 4}, Scelti(sistemaCorrente.aEuroNumeri))
                         fa.CheckBox1.Checked = True
-                        DoppioClic(fa, fa.DataGridViewNC, 3, 4)
+                        DoppioClic(fa.DataGridViewNC, 3, 4)
                         Assert.Equal(6, Scelti(sistemaCorrente.aEuroNumeri).Count)
                         Assert.Equal(6, sistemaCorrente.en)
                         fa.CheckBox1.Checked = False
-                        DoppioClic(fa, fa.DataGridViewNC, 8, 4)
+                        DoppioClic(fa.DataGridViewNC, 8, 4)
                         Assert.Equal(8, sistemaCorrente.en)
                         fa.Ok.PerformClick()
                     End Sub)
