@@ -67,14 +67,16 @@ Public Class JobsTests
         Return Enumerable.Range(0, flags.Count).Where(Function(i) flags(i)).ToList()
     End Function
 
+    ''' <summary>The first k numbers of a statistics list (slots 1 to k), in ascending order.</summary>
+    Private Shared Function Primi(ByVal lista As IEnumerable(Of Object), ByVal k As Integer) As IEnumerable(Of Integer)
+        Return lista.Skip(1).Take(k).Select(Function(x) CInt(x.Numero)).OrderBy(Function(x) x)
+    End Function
+
     <Fact>
     Public Sub AggiungiNumeri_FrequentiRitardatariProbabiliCasuali()
+        Archivio()
         Nuovo()
-        For i = 1 To 50
-            aFreq(i) = New Freq With {.Numero = CByte(i)}
-            aRit(i) = New Rit With {.Numero = CByte(51 - i)}
-            aProb(i) = New Prob With {.Numero = CByte((i + 9) Mod 50 + 1)}
-        Next
+        Inizializza.ColonneVincenti()
         Apri(Sub() Forms.formMain.menuSistema_AggiungiNumeri.PerformClick(),
                     Sub(f)
                         Dim fa = DirectCast(f, formAggiungiNumeri)
@@ -82,18 +84,18 @@ Public Class JobsTests
                         Assert.False(fa.DataGridViewNF.Rows(4).IsNewRow)
                         fa.CheckBox1.Checked = False
                         DoppioClic(fa.DataGridViewNF, 5, 10)
-                        Assert.Equal({1, 2, 3, 4, 5}, Scelti(sistemaCorrente.aNumeri))
+                        Assert.Equal(Primi(aFreq, 5), Scelti(sistemaCorrente.aNumeri))
                         fa.CheckBox1.Checked = True
                         DoppioClic(fa.DataGridViewNR, 3, 10)
-                        Assert.Equal({1, 2, 3, 4, 5, 48, 49, 50}, Scelti(sistemaCorrente.aNumeri))
+                        Assert.Equal(Primi(aFreq, 5).Union(Primi(aRit, 3)).OrderBy(Function(x) x), Scelti(sistemaCorrente.aNumeri))
                         fa.CheckBox1.Checked = False
                         DoppioClic(fa.DataGridViewNP, 10, 10)
-                        Assert.Equal(Enumerable.Range(11, 10), Scelti(sistemaCorrente.aNumeri))
+                        Assert.Equal(Primi(aProb, 10), Scelti(sistemaCorrente.aNumeri))
                         fa.CheckBox1.Checked = True
                         DoppioClic(fa.DataGridViewNC, 20, 10)
                         Assert.Equal(30, Scelti(sistemaCorrente.aNumeri).Count)
                         Assert.Equal(30, sistemaCorrente.n)
-                        Assert.Subset(New HashSet(Of Integer)(Scelti(sistemaCorrente.aNumeri)), New HashSet(Of Integer)(Enumerable.Range(11, 10)))
+                        Assert.Subset(New HashSet(Of Integer)(Scelti(sistemaCorrente.aNumeri)), New HashSet(Of Integer)(Primi(aProb, 10)))
                         fa.CheckBox1.Checked = False
                         DoppioClic(fa.DataGridViewNC, 7, 10)
                         Assert.Equal(7, Scelti(sistemaCorrente.aNumeri).Count)
@@ -104,24 +106,21 @@ Public Class JobsTests
 
     <Fact>
     Public Sub AggiungiEuronumeri_FrequentiRitardatariProbabiliCasuali()
+        Archivio()
         Nuovo()
-        For i = 1 To 8
-            aFreqEuro(i) = New FreqEuro With {.Numero = CByte(i)}
-            aRitEuro(i) = New RitEuro With {.Numero = CByte(9 - i)}
-            aProbEuro(i) = New ProbEuro With {.Numero = CByte(i Mod 8 + 1)}
-        Next
+        Inizializza.ColonneVincenti()
         Apri(Sub() Forms.formMain.menuSistema_AggiungiEuronumeri.PerformClick(),
                     Sub(f)
                         Dim fa = DirectCast(f, formAggiungiEuronumeri)
                         fa.CheckBox1.Checked = False
                         DoppioClic(fa.DataGridViewNF, 2, 4)
-                        Assert.Equal({1, 2}, Scelti(sistemaCorrente.aEuroNumeri))
+                        Assert.Equal(Primi(aFreqEuro, 2), Scelti(sistemaCorrente.aEuroNumeri))
                         fa.CheckBox1.Checked = True
                         DoppioClic(fa.DataGridViewNR, 2, 4)
-                        Assert.Equal({1, 2, 7, 8}, Scelti(sistemaCorrente.aEuroNumeri))
+                        Assert.Equal(Primi(aFreqEuro, 2).Union(Primi(aRitEuro, 2)).OrderBy(Function(x) x), Scelti(sistemaCorrente.aEuroNumeri))
                         fa.CheckBox1.Checked = False
                         DoppioClic(fa.DataGridViewNP, 3, 4)
-                        Assert.Equal({2, 3, 4}, Scelti(sistemaCorrente.aEuroNumeri))
+                        Assert.Equal(Primi(aProbEuro, 3), Scelti(sistemaCorrente.aEuroNumeri))
                         fa.CheckBox1.Checked = True
                         DoppioClic(fa.DataGridViewNC, 3, 4)
                         Assert.Equal(6, Scelti(sistemaCorrente.aEuroNumeri).Count)
