@@ -7,7 +7,7 @@ Public Class formInfoSistema
 
         ' Le stesse informazioni che la stampa del tabulato riporta nell'intestazione.
         aggiungi(tradDirect("Nome sistema"), sistemaCorrente.nomeSistema)
-        aggiungi(tradDirect("Concorso"), formSistemaClassico.TextNumeroConcorso.Text + " " + tradDirect("del") + " " + formSistemaClassico.TextData.Text)
+        aggiungi(tradDirect("Concorso"), formSistemaClassico.TextNumeroConcorso.Text + " " + tradDirect("del") + " " + formSistemaClassico.DataSistema.Text)
         aggiungi(tradDirect("Colonne integrali"), sistemaCorrente.colInt.ToString())
         aggiungi(tradDirect("Colonne condizionate"), sistemaCorrente.colCond.ToString())
         aggiungi(tradDirect("Colonne ridotte"), sistemaCorrente.colRid.ToString())
