@@ -131,7 +131,7 @@ Public Class ResultsTests
     <Fact>
     Public Sub AboutShowsTheAssemblyInfo()
         Dim testi As String = Nothing
-        WithDialogs(Sub() Forms.formMain.GetType().GetMethod("menuHelp_About_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.formMain, {Nothing, EventArgs.Empty}),
+        WithDialogs(AddressOf Forms.formMain.menuHelp_About.PerformClick,
                     Sub(f As Form)
                         testi = TextOf(f)
                         f.DialogResult = DialogResult.OK
