@@ -56,7 +56,7 @@ Partial Public Class formImpostazioniStampa
         Sched1ScrittaY = CSng(textSched1ScrittaY.Text)
         My.Computer.Registry.SetValue(keyNamePrint, "Sched1ScrittaY", Sched1ScrittaY)
 
-        Sched1ScrittaFont = comboSched5ScrittaFont.Text
+        Sched1ScrittaFont = comboSched1ScrittaFont.Text
         My.Computer.Registry.SetValue(keyNamePrint, "Sched1ScrittaFont", Sched1ScrittaFont)
         ' CInt rounds instead of truncating, and halves go to the even integer. With a point as
         ' decimal separator, "10.5" becomes 10 and "11.5" becomes 12.
@@ -112,7 +112,7 @@ Partial Public Class formImpostazioniStampa
         If MsgBox("Riportare le impostazioni di stampa ai valori di default?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ' DeleteSubKey throws if the key does not exist, or if it has subkeys of its own. In
             ' either case the defaults are not restored.
-            My.Computer.Registry.CurrentUser.DeleteSubKey("Software\" + My.Application.Info.Title + "\Stampa\")
+            My.Computer.Registry.CurrentUser.DeleteSubKey("Software\" + My.Application.Info.Title + "\Stampa")
             ' The two init calls run only after the key has been deleted.
             initPrintSettings()
             initPrint()
