@@ -93,10 +93,15 @@ Public Class ArchiveTests
     End Function
 
     <Fact>
-    Public Sub StartReadsTheArchiveIntoTheStatistics()
+    Public Sub StartReadsTheSettingsAndTheArchiveIntoTheStatistics()
         BuildArchive(folderAppData)
-        Inizializza.Impostazioni()
-        Inizializza.ColonneVincenti()
+        My.Computer.Registry.SetValue(keyName, "Costo Colonna", 3)
+        Dim main As New formMain()
+        main.Show()
+        Assert.Equal(3.0F, costoColonna)
+        Assert.True(main.Timer1.Enabled)
+        main.Dispose()
+        My.Computer.Registry.SetValue(keyName, "Costo Colonna", 2)
         Assert.Equal(40, NumeroColonne)
         ' Newest draw first: concorso 40 of 17/05/2024, 5 7 28 46 48 + 5 7.
         Assert.Equal(40, cv(1).concorso)

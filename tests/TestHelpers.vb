@@ -1,5 +1,7 @@
 Imports System.IO
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Shared test helpers: an isolated data folder per run, and a way to answer the modal message
 ''' boxes and dialogs that a job opens, so a test can run it as a user would.
