@@ -27,6 +27,9 @@ Public Class formSomma
             TextBoxMin.Text = MIN
             TextBoxMax.Text = MAX
         End If
+        ' The sliders start unable to cross, as the Scroll handlers keep them.
+        TrackBarMax.Minimum = TrackBarMin.Value
+        TrackBarMin.Maximum = TrackBarMax.Value
         If (sistemaCorrente.Somma) Then
             Check1.CheckState = CheckState.Checked
         Else

@@ -83,25 +83,28 @@ Public Class ConditionTests
     <Fact>
     Public Sub SommaSlidersAndOkSetTheRange()
         NuovoSistema()
+        sistemaCorrente.SommaMin = 100
+        sistemaCorrente.SommaMax = 150
         ' Two past draws, summing to 15 and 110.
         cv = {Nothing, New ColArchivio With {.col = New List(Of UInteger)({1, 2, 3, 4, 5})}, New ColArchivio With {.col = New List(Of UInteger)({20, 21, 22, 23, 24})}}
         Dim f = Forms.formSomma
         f.Show()
-        Assert.Equal("100%", f.LabelCopertura.Text)
-        f.TrackBarMin.Value = 100
-        Chiama(f, "TrackBarMin_Scroll")
-        f.TrackBarMax.Value = 150
-        Chiama(f, "TrackBarMax_Scroll")
-        Assert.Equal(100, f.TrackBarMax.Minimum)
-        Assert.Equal("150", f.TextBoxMax.Text)
-        Chiama(f, "TrackBarMax_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal("50%", f.LabelCopertura.Text)
+        ' The sliders can't cross: Min stops at Max's value and the other way round.
+        Assert.Equal(150, f.TrackBarMin.Maximum)
+        Assert.Equal(100, f.TrackBarMax.Minimum)
+        f.TrackBarMin.Value = 120
+        Chiama(f, "TrackBarMin_Scroll")
+        Assert.Equal(120, f.TrackBarMax.Minimum)
+        Assert.Equal("120", f.TextBoxMin.Text)
+        Chiama(f, "TrackBarMin_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.Equal("0%", f.LabelCopertura.Text)
         f.Check1.Checked = True
         f.OK.PerformClick()
         cv = Nothing
 
         Assert.True(sistemaCorrente.Somma)
-        Assert.Equal(100, sistemaCorrente.SommaMin)
+        Assert.Equal(120, sistemaCorrente.SommaMin)
         Assert.Equal(150, sistemaCorrente.SommaMax)
         Assert.True(Forms.formCondizionamenti.CheckSomma.Checked)
     End Sub
