@@ -11,8 +11,8 @@ Public Class ConditionTests
         Return f.Controls.Find(nome, True)(0)
     End Function
 
-    Private Shared Sub Chiama(ByVal o As Object, ByVal metodo As String, Optional ByVal e As EventArgs = Nothing)
-        o.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(o, {o, If(e, EventArgs.Empty)})
+    Private Shared Sub Chiama(ByVal o As Object, ByVal metodo As String, Optional ByVal e As EventArgs = Nothing, Optional ByVal sender As Object = Nothing)
+        o.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(o, {If(sender, o), If(e, EventArgs.Empty)})
     End Sub
 
     ''' <summary>8 numbers 1..8: 56 integral columns.</summary>
@@ -131,6 +131,10 @@ Public Class ConditionTests
         Assert.IsType(Of Eurojackpot_3000.formGemelli)(seen.Single())
         Assert.False(cond.CheckGemelli.Checked)
         Assert.False(sistemaCorrente.Gemelli)
+
+        ' A label opens its dialog.
+        seen = WithDialogs(Sub() Chiama(cond, "lblCond_ClickEvent", sender:=cond.lblCondConsecutivi), Sub(f) Ctl(f, "Annulla").PerformClick())
+        Assert.IsType(Of Eurojackpot_3000.formConsecutivi)(seen.Single())
     End Sub
 
     <Fact>
