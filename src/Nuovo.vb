@@ -9,6 +9,8 @@ Module Nuovo
         End If
         Inizializza.disabilitaControlli("N")
         sistemaCorrente = New Sistema()
+        ' The new system has no conditions: the window opens again with none ticked.
+        formCondizionamenti.Close()
         formSistemaClassico.MdiParent = formMain
         formSistemaClassico.Show()
         Inizializza.abilitaControlli("N")

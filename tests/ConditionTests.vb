@@ -138,10 +138,15 @@ Public Class ConditionTests
     End Sub
 
     <Fact>
-    Public Sub FinestreMenuShowsHidesAndPlacesTheWindows()
+    Public Sub NewSystemAndFinestreMenuShowHideAndPlaceTheWindows()
         Dim main = Forms.formMain
         If Not main.Visible Then WithDialogs(Sub() main.Show(), Answering(DialogResult.Cancel))
         WithDialogs(Sub() main.menuFile_Nuovo.PerformClick(), Answering(DialogResult.No))
+        sistemaCorrente.PariAmmessi(2) = True
+        Forms.formCondizionamenti.CheckPari.Checked = True
+        ' A new system starts with no condition ticked.
+        WithDialogs(Sub() main.menuFile_Nuovo.PerformClick(), Answering(DialogResult.No))
+        Assert.False(Forms.formCondizionamenti.CheckPari.Checked)
 
         Assert.True(Forms.formCondizionamenti.Visible)
         main.menuFinestre_Condizionamenti.PerformClick()
