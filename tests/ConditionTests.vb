@@ -142,8 +142,12 @@ Public Class ConditionTests
         Dim main = Forms.formMain
         If Not main.Visible Then WithDialogs(Sub() main.Show(), Answering(DialogResult.Cancel))
         WithDialogs(Sub() main.menuFile_Nuovo.PerformClick(), Answering(DialogResult.No))
-        sistemaCorrente.PariAmmessi(2) = True
-        Forms.formCondizionamenti.CheckPari.Checked = True
+        WithDialogs(Sub() Forms.formCondizionamenti.CheckPari.Checked = True, Sub(f)
+                                                                              Ctl(f, "Button2").PerformClick()
+                                                                              Ctl(f, "OK").PerformClick()
+                                                                          End Sub)
+        ' The windows disabled while the dialog was open are given back.
+        Assert.True(main.Enabled And Forms.formCondizionamenti.Enabled)
         ' A new system starts with no condition ticked.
         WithDialogs(Sub() main.menuFile_Nuovo.PerformClick(), Answering(DialogResult.No))
         Assert.False(Forms.formCondizionamenti.CheckPari.Checked)
