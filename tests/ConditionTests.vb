@@ -15,7 +15,7 @@ Public Class ConditionTests
         o.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(o, {If(sender, o), If(e, EventArgs.Empty)})
     End Sub
 
-    ''' <summary>8 numbers 1..8: 56 integral columns.</summary>
+    ''' <summary>8 numbers 1..8: 56 integral columns; the system's menus enabled.</summary>
     Private Shared Sub NuovoSistema()
         sistemaCorrente = New Eurojackpot_3000.Sistema()
         For i As Integer = 1 To 8
@@ -23,6 +23,7 @@ Public Class ConditionTests
         Next
         sistemaCorrente.n = 8
         sistemaCorrente.colInt = 56
+        Eurojackpot_3000.Inizializza.abilitaControlli("N")
     End Sub
 
     <Theory>
@@ -37,13 +38,14 @@ Public Class ConditionTests
     <InlineData("Complementari", "ComplementariAmmessi")>
     Public Sub DialogOkStoresTheAllowedValuesAndActivatesTheCondition(ByVal cond As String, ByVal ammessi As String)
         NuovoSistema()
-        Dim f As Form = Forms.GetType().GetProperty("form" & cond).GetValue(Forms)
-        f.Show()
-        Ctl(f, "Button2").PerformClick()
-        Ctl(f, "Check1").Checked = True
-        Ctl(f, "OK").PerformClick()
+        Dim voce As ToolStripMenuItem = Forms.formMain.GetType().GetProperty("menuCondizionamenti_" & cond, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forms.formMain)
+        Dim seen = WithDialogs(Sub() voce.PerformClick(), Sub(f)
+                                                              Ctl(f, "Button2").PerformClick()
+                                                              Ctl(f, "Check1").Checked = True
+                                                              Ctl(f, "OK").PerformClick()
+                                                          End Sub)
 
-        Assert.True(f.IsDisposed)
+        Assert.Equal("form" & cond, seen.Single().Name)
         Dim valori() As Boolean = GetType(Eurojackpot_3000.Sistema).GetField(ammessi).GetValue(sistemaCorrente)
         Assert.Equal({2}, Enumerable.Range(0, valori.Length).Where(Function(i) valori(i)))
         Assert.True(GetType(Eurojackpot_3000.Sistema).GetField(cond).GetValue(sistemaCorrente))
