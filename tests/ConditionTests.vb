@@ -77,7 +77,8 @@ Public Class ConditionTests
         el.Show()
         Chiama(el, "Timer1_Tick")
 
-        Assert.InRange(sistemaCorrente.colCond, 1, 55)
+        ' C(4,2)*C(4,3) + C(4,3)*C(4,2) of the 56 columns have 2 or 3 of the even 2, 4, 6, 8.
+        Assert.Equal(48, sistemaCorrente.colCond)
         Assert.All(sistemaCorrente.aColCond, Sub(c) Assert.InRange(c.Where(Function(x) x Mod 2 = 0).Count(), 2, 3))
         Assert.Equal(sistemaCorrente.colCond.ToString, Forms.formSistemaClassico.labelColCond.Text)
     End Sub
