@@ -13,6 +13,8 @@ Module Inizializza
     Sub Impostazioni()
         'Stringa Query connessione al database
         queryString = "SELECT * FROM Estrazioni ORDER BY Concorso DESC, Data DESC"
+        ' |DataDirectory| in My.Settings.archivioeurojackpotConnectionString names the data folder.
+        AppDomain.CurrentDomain.SetData("DataDirectory", folderAppData)
 
         Dim registryKey As Microsoft.Win32.RegistryKey
         Dim registrySuccess As Microsoft.Win32.RegistryKey
@@ -87,6 +89,11 @@ Module Inizializza
         My.Computer.Registry.SetValue(keyName, "pwd", pwd)
         mail = My.Computer.Registry.GetValue(keyName, "mail", "")
         My.Computer.Registry.SetValue(keyName, "mail", mail)
+
+        urlArchivio = My.Computer.Registry.GetValue(keyName, "archivio", "http://www.archive-host.example/downloads/archivio.zip")
+        My.Computer.Registry.SetValue(keyName, "archivio", urlArchivio)
+        formMain.SourceFile = My.Computer.Registry.GetValue(keyName, "release", "http://www.lotterysoftware.example/release.txt")
+        My.Computer.Registry.SetValue(keyName, "release", formMain.SourceFile)
 
         initPrintSettings()
     End Sub
