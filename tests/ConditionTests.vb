@@ -57,9 +57,9 @@ Public Class ConditionTests
     Public Sub PariTwoOrThreeShowsCoverageAndElaborationKeepsOnlyThoseColumns()
         NuovoSistema()
         ' 4 past draws: one with 2 even numbers, two with 3, one with 4.
+        Dim archivio = cv, conteggi = aPari
         cv = New ColArchivio(4) {}
-        Array.Clear(aPari, 0, aPari.Length)
-        aPari(2) = 1 : aPari(3) = 2 : aPari(4) = 1
+        aPari = {0, 0, 1, 2, 1, 0}
         Try
             Forms.formPari.Show()
             Forms.formPari.Button2.PerformClick()
@@ -69,8 +69,8 @@ Public Class ConditionTests
             Forms.formPari.Check1.Checked = True
             Forms.formPari.OK.PerformClick()
         Finally
-            cv = Nothing
-            Array.Clear(aPari, 0, aPari.Length)
+            cv = archivio
+            aPari = conteggi
         End Try
 
         Dim el = Forms.formElaborazioneClassico
@@ -89,6 +89,7 @@ Public Class ConditionTests
         sistemaCorrente.SommaMin = 100
         sistemaCorrente.SommaMax = 150
         ' Two past draws, summing to 15 and 110.
+        Dim archivio = cv
         cv = {Nothing, New ColArchivio With {.col = New List(Of UInteger)({1, 2, 3, 4, 5})}, New ColArchivio With {.col = New List(Of UInteger)({20, 21, 22, 23, 24})}}
         Dim f = Forms.formSomma
         f.Show()
@@ -104,7 +105,7 @@ Public Class ConditionTests
         Assert.Equal("0%", f.LabelCopertura.Text)
         f.Check1.Checked = True
         f.OK.PerformClick()
-        cv = Nothing
+        cv = archivio
 
         Assert.True(sistemaCorrente.Somma)
         Assert.Equal(120, sistemaCorrente.SommaMin)
