@@ -107,9 +107,13 @@ Public Class formImpostazioni
     End Sub
 
 
-    Private Sub TextBoxCostoCol_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBoxCostoCol.TextChanged
+    Private Sub TextBoxCostoCol_Leave(sender As System.Object, e As System.EventArgs) Handles TextBoxCostoCol.Leave
 
-        TextBoxCostoCol.Text = formatNumber(CSng(TextBoxCostoCol.Text))
+        If IsNumeric(TextBoxCostoCol.Text) Then
+            TextBoxCostoCol.Text = formatNumber(CSng(TextBoxCostoCol.Text))
+        Else
+            TextBoxCostoCol.Text = formatNumber(costoColonna)
+        End If
 
     End Sub
 

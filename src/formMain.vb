@@ -500,7 +500,12 @@ Public Class formMain
 
     Private Sub VaiAlSirtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuHelp_SitoWeb.Click
 
-        System.Diagnostics.Process.Start("http://www.lotterysoftware.example")
+        Try
+            System.Diagnostics.Process.Start("http://www.lotterysoftware.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono 6.6 and later on Linux no longer hand an address or a document to xdg-open.
+            System.Diagnostics.Process.Start("xdg-open", "http://www.lotterysoftware.example")
+        End Try
 
     End Sub
 
@@ -508,7 +513,11 @@ Public Class formMain
 
         ' A relative path, so it is resolved against the current working directory. There is one
         ' file for each value of lingua.
-        System.Diagnostics.Process.Start("release_note_" & lingua & ".html")
+        Try
+            System.Diagnostics.Process.Start("release_note_" & lingua & ".html")
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", "release_note_" & lingua & ".html")
+        End Try
 
     End Sub
 
