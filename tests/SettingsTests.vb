@@ -39,8 +39,11 @@ Public Class SettingsTests
         Dim f = Forms.formImpostazioni
         f.Show()
         Try
+            f.TextBoxCostoCol.Focus()
             f.TextBoxCostoCol.Text = ""
             f.TextBoxCostoCol.Text = (2.5).ToString()
+            f.ButtonOk.Focus()
+            Assert.Equal(Strings.FormatNumber(2.5, 2), f.TextBoxCostoCol.Text)
             f.labelDefaultSave.Text = "/tmp/sistemi/"
             f.TextBoxSmtp.Text = "127.0.0.1"
             f.TextBoxMail.Text = "io@example.org"
