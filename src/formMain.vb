@@ -22,6 +22,7 @@ Public Class formMain
 
         Dim currentProcess As Process = Process.GetCurrentProcess
         For Each proc As Process In Process.GetProcesses
+            Try
 
             If Not proc.Id = currentProcess.Id AndAlso currentProcess.ProcessName.ToUpper.Equals(proc.ProcessName.ToUpper) Then
 
@@ -30,6 +31,9 @@ Public Class formMain
                 End If
             End If
 
+            Catch ex As InvalidOperationException
+                ' Under Mono a process that ends while the list is read can no longer be named.
+            End Try
         Next
         Return True
     End Function
