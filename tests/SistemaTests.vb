@@ -110,4 +110,34 @@ Public Class SistemaTests
         Assert.Equal("", Forms.formSistemaClassico.labelColInt.Text)
     End Sub
 
+    <Fact>
+    Public Sub DeleteRemovesTheFileAndItsRecentEntry()
+        NuovoSistema()
+        Dim nomefile As String = Path.Combine(Path.GetTempPath(), "elimina" & Guid.NewGuid().ToString("N") & ".ejk3000")
+        OpenSave.save(nomefile)
+        Dim domande = WithDialogs(Sub() Forms.formMain.menuFile_Elimina.PerformClick(),
+                                  Sub(f As Form)
+                                      If f.Text = Forms.formMain.DeleteFileDialog.Title Then
+                                          ' Mono's file dialog: type the name, press its Open button
+                                          Tutti(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = nomefile
+                                          f.AcceptButton.PerformClick()
+                                      Else
+                                          f.DialogResult = DialogResult.Yes
+                                      End If
+                                  End Sub)
+        Assert.False(File.Exists(nomefile))
+        Assert.NotEqual(nomefile, filerecente1)
+        Assert.Contains("Vuoi chiuderlo", TextOf(domande(1)))
+        Assert.False(Forms.formSistemaClassico.Visible)
+    End Sub
+
+    Private Shared Function Tutti(ByVal c As Control) As List(Of Control)
+        Dim lista As New List(Of Control)
+        For Each figlio As Control In c.Controls
+            lista.Add(figlio)
+            lista.AddRange(Tutti(figlio))
+        Next
+        Return lista
+    End Function
+
 End Class
