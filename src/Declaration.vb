@@ -4,7 +4,7 @@
 ''' </summary>
 Module Declaration
     ' etichette dei condizionamenti (formCondizionamenti)
-    Public FONTPULSANTE As Color = Color.Black
+    Public FONTPULSANTE As Color = Color.Gray
     Public FONTPULSANTESEL As Color = Color.DarkRed
     ' pulsanti dei valori ammessi nelle finestre dei condizionamenti
     Public SFONDOPULSANTE As Color = Color.WhiteSmoke
