@@ -22,6 +22,7 @@ Public Class formMain
 
         Dim currentProcess As Process = Process.GetCurrentProcess
         For Each proc As Process In Process.GetProcesses
+            Try
 
             If Not proc.Id = currentProcess.Id AndAlso currentProcess.ProcessName.ToUpper.Equals(proc.ProcessName.ToUpper) Then
 
@@ -30,6 +31,9 @@ Public Class formMain
                 End If
             End If
 
+            Catch ex As InvalidOperationException
+                ' Under Mono a process that ends while the list is read can no longer be named.
+            End Try
         Next
         Return True
     End Function
@@ -501,7 +505,12 @@ Public Class formMain
 
     Private Sub VaiAlSirtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuHelp_SitoWeb.Click
 
-        System.Diagnostics.Process.Start("http://www.lotterysoftware.example")
+        Try
+            System.Diagnostics.Process.Start("http://www.lotterysoftware.example")
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono 6.6 and later on Linux no longer hand an address or a document to xdg-open.
+            System.Diagnostics.Process.Start("xdg-open", "http://www.lotterysoftware.example")
+        End Try
 
     End Sub
 
@@ -509,7 +518,11 @@ Public Class formMain
 
         ' A relative path, so it is resolved against the current working directory. There is one
         ' file for each value of lingua.
-        System.Diagnostics.Process.Start("release_note_" & lingua & ".html")
+        Try
+            System.Diagnostics.Process.Start("release_note_" & lingua & ".html")
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", "release_note_" & lingua & ".html")
+        End Try
 
     End Sub
 
