@@ -3,7 +3,8 @@ Public Class formAggiungiNumeri
     Private Sub AggiungiNumeri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim x As Integer
 
-        ' Five rows, 0 to 4, that the loop below fills (a read-only grid shows no new-row entry).
+        ' Five real rows, 0 to 4, that the loop below fills; Mono does not show values put in the
+        ' grid's new-row entry, which stays below them.
         Me.DataGridViewNC.Rows.Add(5)
         Me.DataGridViewNC.ForeColor = Color.Gray
         Me.DataGridViewNF.Rows.Add(5)
