@@ -71,6 +71,7 @@ Public Class SistemaTests
         Assert.Equal("42", Forms.formSistemaClassico.TextNumeroConcorso.Text)
         Assert.Equal(New Date(2024, 5, 3), Forms.formSistemaClassico.DataSistema.Value.Date)
         Assert.Equal("21", Forms.formSistemaClassico.labelColInt.Text)
+        Assert.Equal("7", Forms.formSistemaClassico.labelNumSel.Text)
         File.Delete(nomefile)
     End Sub
 
