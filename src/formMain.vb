@@ -163,9 +163,13 @@ Public Class formMain
     Private Sub menuFile_Chiudi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuFile_Chiudi.Click
 
         formSistemaClassico.Close()
+        If isClosingCancel Then
+            isClosingCancel = False
+            Exit Sub
+        End If
         formCondizionamenti.Close()
 
-        Inizializza.disabilitaControlli("N")
+        Inizializza.disabilitaControlli("C")
 
     End Sub
 
@@ -542,9 +546,13 @@ Public Class formMain
                 Dim nn As Integer = MsgBox(Traduci.tradDirect("Hai eliminato il file aperto. Vuoi chiuderlo?"), MsgBoxStyle.Question + MsgBoxStyle.YesNo)
                 If nn = 6 Then
                     formSistemaClassico.Close()
+                    If isClosingCancel Then
+                        isClosingCancel = False
+                        Exit Sub
+                    End If
                     formCondizionamenti.Close()
 
-                    Inizializza.disabilitaControlli("N")
+                    Inizializza.disabilitaControlli("C")
                 ElseIf nn = 7 Then
                 End If
             End If

@@ -38,7 +38,8 @@ Public Class formSistemaClassico
 
     ''' <summary>
     ''' Repaints both grids from aNumeri, Numeri_Fisse and aEuroNumeri, writes the two counts and
-    ''' sets colInt to the number of 5-number columns of the chosen numbers, C(n,5).
+    ''' sets colInt to the number of 5-number columns of the chosen numbers, C(n,5). Every change of
+    ''' numbers comes through here, so the system counts as changed (Load, Nuovo and open reset it).
     ''' </summary>
     Public Sub inizializza_numeri()
         Dim labelNumero As Label
@@ -81,6 +82,7 @@ Public Class formSistemaClassico
         Next
         sistemaCorrente.colInt = colonne
         labelColInt.Text = sistemaCorrente.colInt
+        isUpdated = True
     End Sub
 
     Private Sub Numero_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
@@ -119,7 +121,6 @@ Public Class formSistemaClassico
         inizializza_numeri()
         formMain.menuSistema_Elabora.Enabled = sistemaCorrente.n > 4 And sistemaCorrente.en > 1
         formMain.toolbar_Elabora.Enabled = formMain.menuSistema_Elabora.Enabled
-        isUpdated = True
     End Sub
 
     Private Sub ComboGaranzia_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboGaranzia.SelectedIndexChanged
@@ -140,15 +141,16 @@ Public Class formSistemaClassico
     End Sub
 
     ''' <summary>
-    ''' With unsaved changes asks whether to save: Yes saves, No closes, Cancel keeps the window
-    ''' open and sets isClosingCancel for the caller (Nuovo, OpenSave.open).
+    ''' With unsaved changes asks whether to save: Yes saves, No closes, Cancel (or Yes with the
+    ''' save dialog cancelled) keeps the window open and sets isClosingCancel for the caller (Nuovo,
+    ''' OpenSave.open, Chiudi, Elimina).
     ''' </summary>
     Private Sub formSistemaClassico_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Not isUpdated Then Exit Sub
         Select Case MsgBox(Traduci.tradDirect("Vuoi salvare le modifiche al sistema?"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question)
             Case MsgBoxResult.Yes
                 formMain.Save()
-                isUpdated = False
+                If isUpdated Then e.Cancel = True : isClosingCancel = True
             Case MsgBoxResult.No
                 isUpdated = False
             Case Else

@@ -112,16 +112,17 @@ Public Class formStampaSchedine
         ' StampaSchedina receives this Graphics with millimetre units already set.
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
         Dim colore As System.Drawing.SolidBrush
-        ' Marker index 0 is "Pallino", which uses the circle colour. Colour index 0 is "Nero" and
-        ' gives black. Any other index gives DimGray.
-        If comboSched1Marcatore.SelectedIndex = 0 Then
-            If ComboSched1CircColor.SelectedIndex = 0 Then
+        ' The combos of the chosen slip kind give the colour. Marker index 0 is "Pallino", which
+        ' uses the circle colour. Colour index 0 is "Nero" and gives black. Any other index gives
+        ' DimGray.
+        If If(radioTipoSchedina1.Checked, comboSched1Marcatore, comboSched5Marcatore).SelectedIndex = 0 Then
+            If If(radioTipoSchedina1.Checked, ComboSched1CircColor, ComboSched5CircColor).SelectedIndex = 0 Then
                 colore = New System.Drawing.SolidBrush(Color.Black)
             Else
                 colore = New System.Drawing.SolidBrush(Color.DimGray)
             End If
         Else
-            If ComboSched1RectColor.SelectedIndex = 0 Then
+            If If(radioTipoSchedina1.Checked, ComboSched1RectColor, ComboSched5RectColor).SelectedIndex = 0 Then
                 colore = New System.Drawing.SolidBrush(Color.Black)
             Else
                 colore = New System.Drawing.SolidBrush(Color.DimGray)
@@ -233,10 +234,9 @@ Public Class formStampaSchedine
 
     Private Sub initPrint()
 
-        ' The field is still Nothing on first load, so this picks the five-panel radio. Checking
-        ' it raises CheckedChanged, which runs setTipoSched and sets numeSched before any
-        ' validation reads it.
-        If tipoSched = "1" Then
+        ' The slip kind saved in Impostazioni di stampa is preselected. Checking it raises
+        ' CheckedChanged, which runs setTipoSched and sets numeSched before any validation reads it.
+        If GlobalVar.tipoSched = "1" Then
             radioTipoSchedina1.Checked = True
         Else
             radioTipoSchedina5.Checked = True

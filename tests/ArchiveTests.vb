@@ -152,14 +152,22 @@ Public Class ArchiveTests
 
     <Fact>
     Public Sub ReleaseCheckShowsTheNewVersionInThePopup()
+        ' formMain's own Timer1, started by an earlier test's Load, ticks every 15 s: stop it, and
+        ' download to this test's folder, so a download under way elsewhere can't hold the file.
+        Dim main = Forms.formMain
+        main.Timer1.Stop()
+        main.DestinationFile = folderAppData & "release.txt"
+        ' Mono runs the download's completion on the first thread that made a window, and My.Forms
+        ' holds one formPopup per thread: look for the popup among all open windows.
+        Dim popup As Func(Of formPopup) = Function() Application.OpenForms.OfType(Of formPopup)().FirstOrDefault(Function(f) f.Visible)
         WithServer(Sub(url)
                        My.Computer.Registry.SetValue(keyName, "release", url & "release.txt")
                        Inizializza.Impostazioni()
-                       GetType(formMain).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.formMain, {Nothing, EventArgs.Empty})
-                       WaitFor(Function() Forms.formPopup.Visible)
+                       GetType(formMain).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {Nothing, EventArgs.Empty})
+                       WaitFor(Function() popup() IsNot Nothing)
                    End Sub)
-        Assert.Equal("Nuova versione 1.3.0.0 disponibile", Forms.formPopup.Label2.Text)
-        Forms.formPopup.Close()
+        Assert.Equal("Nuova versione 1.3.0.0 disponibile", popup().Label2.Text)
+        popup().Close()
     End Sub
 
 End Class

@@ -102,6 +102,9 @@ Public Class JobsTests
                         fa.Ok.PerformClick()
                     End Sub)
         Assert.Equal(7, sistemaCorrente.n)
+        ' the added numbers count as a change: Chiudi asks to save them
+        Dim domande = WithDialogs(Sub() Forms.formMain.menuFile_Chiudi.PerformClick(), Answering(DialogResult.No))
+        Assert.Contains("salvare", TextOf(domande(0)))
     End Sub
 
     <Fact>

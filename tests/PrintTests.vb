@@ -82,12 +82,15 @@ Public Class PrintTests
         f.CheckBoxNumSched.Checked = False
         f.CheckBoxCostoSchedina.Checked = False
         f.comboSched5ScrittaFontSize.Text = "20"
+        f.ComboSched5CircColor.SelectedIndex = 1 ' Grigio, for 5 panels only
         Prepara(f, 1)
         Dim pagine = Stampa(f.PrintDocument1, Gestore(f), 390, 867)
         f.Close()
         Assert.Equal(3, pagine.Count)
         ' colonna 1 (1, 11, 21, 31, 41) nel pannello 1: il numero 1 in alto a sinistra
         Assert.True(Segnato(pagine(0), GlobalVar.Sched5X + 1.2, GlobalVar.Sched5Y + 1.2))
+        ' in grigio, non nel nero scelto per le schedine da 1 pannello
+        Assert.InRange(pagine(0).GetPixel(CInt((GlobalVar.Sched5X + 1.2) / 25.4 * 100), CInt((GlobalVar.Sched5Y + 1.2) / 25.4 * 100)).R, 60, 160)
         ' la terza schedina ha le colonne 11 e 12 soltanto: il pannello 3 è vuoto
         Assert.False(Segnato(pagine(2), GlobalVar.Sched5X + 1.2, GlobalVar.Sched5Y + 2 * GlobalVar.Sched5DistYPanel + 1.2))
         ' "Concorso 42 del <data>" nel font scelto (20 punti) arriva oltre i 60 mm (a 8 punti no);
@@ -168,12 +171,17 @@ Public Class PrintTests
         f.Sched5DistUp.PerformClick()
         f.comboSched1ScrittaFont.Text = "Tahoma"
         f.comboSched5ScrittaFont.Text = "Verdana"
+        f.radioTipoSchedina1.Checked = True
         f.buttonOK.PerformClick()
         Inizializza.initPrintSettings()
         Assert.Equal(80.0F, GlobalVar.Sched1X)
         Assert.Equal(1, GlobalVar.Sched5Marcatore)
         Assert.Equal(3.1F, GlobalVar.Sched5DistY, 3)
         Assert.Equal("Tahoma", GlobalVar.Sched1ScrittaFont)
+        ' Stampa schedine si apre sul tipo di schedina salvato
+        Forms.formStampaSchedine.Show()
+        Assert.True(Forms.formStampaSchedine.radioTipoSchedina1.Checked)
+        Forms.formStampaSchedine.Close()
 
         f = Forms.formImpostazioniStampa
         f.Show()

@@ -80,11 +80,24 @@ Public Class SistemaTests
         NuovoSistema()
         Dim domande = WithDialogs(Sub() Forms.formMain.menuFile_Chiudi.PerformClick(), Answering(DialogResult.Cancel))
         Assert.Contains("salvare", TextOf(domande(0)))
+        ' Annulla leaves everything as it was, and a following Nuovo opens a new system
         Assert.True(Forms.formSistemaClassico.Visible)
-        Assert.True(isClosingCancel)
-        isClosingCancel = False
+        Assert.True(Forms.formCondizionamenti.Visible)
+        Assert.True(Forms.formMain.menuFile_Salva.Enabled)
+        WithDialogs(Sub() Forms.formMain.menuFile_Nuovo.PerformClick(), Answering(DialogResult.No))
+        Assert.True(Forms.formSistemaClassico.Visible)
+        Assert.Equal(0, sistemaCorrente.n)
+        ' Sì, then Annulla in the save dialog: the system, never saved, stays open
+        Clicca("Label1")
+        domande = WithDialogs(Sub() Forms.formMain.menuFile_Chiudi.PerformClick(),
+                              Sub(f) f.DialogResult = If(f.Text = Forms.formMain.SaveFileDialog.Title, DialogResult.Cancel, DialogResult.Yes))
+        Assert.Equal(2, domande.Count)
+        Assert.True(Forms.formSistemaClassico.Visible)
+        ' No closes it, and with no system open the file items are off
         WithDialogs(Sub() Forms.formMain.menuFile_Chiudi.PerformClick(), Answering(DialogResult.No))
         Assert.False(Forms.formSistemaClassico.Visible)
+        Assert.False(Forms.formMain.menuFile_Salva.Enabled)
+        Assert.False(Forms.formMain.toolbar_Salva.Enabled)
     End Sub
 
     <Fact>
@@ -130,6 +143,7 @@ Public Class SistemaTests
         Assert.NotEqual(nomefile, filerecente1)
         Assert.Contains("Vuoi chiuderlo", TextOf(domande(1)))
         Assert.False(Forms.formSistemaClassico.Visible)
+        Assert.False(Forms.formMain.menuFile_Salva.Enabled)
     End Sub
 
     Private Shared Function Tutti(ByVal c As Control) As List(Of Control)
