@@ -545,14 +545,8 @@ Public Class formMain
             If pathFile = DeleteFileDialog.FileName Then
                 Dim nn As Integer = MsgBox(Traduci.tradDirect("Hai eliminato il file aperto. Vuoi chiuderlo?"), MsgBoxStyle.Question + MsgBoxStyle.YesNo)
                 If nn = 6 Then
-                    formSistemaClassico.Close()
-                    If isClosingCancel Then
-                        isClosingCancel = False
-                        Exit Sub
-                    End If
-                    formCondizionamenti.Close()
-
-                    Inizializza.disabilitaControlli("C")
+                    ' the same close as File > Chiudi
+                    menuFile_Chiudi_Click(sender, e)
                 ElseIf nn = 7 Then
                 End If
             End If
