@@ -22,6 +22,7 @@ Module Inizializza
         ' already exists.
         registryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software")
         registrySuccess = registryKey.CreateSubKey(My.Application.Info.Title)
+        registrySuccess.Close() : registryKey.Close()
 
         ' Registry.GetValue returns the default when the value is missing, but Nothing when the
         ' key named by keyName does not exist.
@@ -109,6 +110,7 @@ Module Inizializza
         ' Creates Software\<application title>\Stampa under HKCU before any print value is read.
         registryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\" & My.Application.Info.Title)
         registrySuccess = registryKey.CreateSubKey("Stampa")
+        registrySuccess.Close() : registryKey.Close()
         tipoSched = My.Computer.Registry.GetValue(keyNamePrint, "tipoSched", "5")
         My.Computer.Registry.SetValue(keyNamePrint, "tipoSched", tipoSched)
 
@@ -855,6 +857,7 @@ Module Inizializza
                     Next
                     If flgRit Then Exit For
                 Next
+                If flgRit = False Then aRitEuro(i).rf = NumeroColonne
             Next
 
             'ordinamento dei ritardi

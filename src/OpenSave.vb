@@ -18,14 +18,16 @@ Module OpenSave
         formMain.Text = My.Application.Info.Title & " - " & nome
         bf = New BinaryFormatter()
         fs = New FileStream(nomefile, FileMode.Create, FileAccess.Write, FileShare.None)
-        bf.Serialize(fs, sistemaCorrente)
-        fs.Close()
+        Using fs
+            bf.Serialize(fs, sistemaCorrente)
+        End Using
         Inizializza.AggiornaFilerecenti(nomefile)
         isUpdated = False
     End Sub
 
     Public Sub open(ByVal nomefile As String)
-        Dim bf As New BinaryFormatter()
+        ' A system file may come from someone else: it may name no type but a Sistema's own.
+        Dim bf As New BinaryFormatter() With {.Binder = New SistemaBinder()}
         If formSistemaClassico.Visible Then
             formSistemaClassico.Close()
         End If
@@ -34,9 +36,9 @@ Module OpenSave
             Exit Sub
         End If
         Try
-            Dim fs As New FileStream(nomefile, FileMode.Open, FileAccess.Read, FileShare.None)
-            sistemaCorrente = CType(bf.Deserialize(fs), Sistema)
-            fs.Close()
+            Using fs As New FileStream(nomefile, FileMode.Open, FileAccess.Read, FileShare.None)
+                sistemaCorrente = CType(bf.Deserialize(fs), Sistema)
+            End Using
             Inizializza.OpenSistema()
             Inizializza.AggiornaFilerecenti(nomefile)
             pathFile = nomefile
@@ -50,5 +52,19 @@ Module OpenSave
         isUpdated = False
         isClosingCancel = False
     End Sub
+
+    ''' <summary>
+    ''' The types a saved Sistema is made of; any other type in a file stops its reading.
+    ''' </summary>
+    Private Class SistemaBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            For Each t In {GetType(Sistema), GetType(List(Of Boolean)), GetType(List(Of UInteger)), GetType(List(Of List(Of UInteger)))}
+                If typeName = t.FullName Then Return t
+            Next
+            Throw New System.Runtime.Serialization.SerializationException(typeName)
+        End Function
+    End Class
 
 End Module

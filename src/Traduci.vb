@@ -11,7 +11,7 @@ Module Traduci
             If TypeOf ctrl Is ToolStripButton Then
                 If resMgr.GetString(CType(ctrl, ToolStripButton).Text) IsNot Nothing Then
                     CType(ctrl, ToolStripButton).Text = resMgr.GetString(CType(ctrl, ToolStripButton).Text)
-                    CType(ctrl, ToolStripButton).ToolTipText = resMgr.GetString(CType(ctrl, ToolStripButton).Text)
+                    CType(ctrl, ToolStripButton).ToolTipText = CType(ctrl, ToolStripButton).Text
                 End If
             End If
         Next

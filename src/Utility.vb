@@ -11,7 +11,7 @@ Module Utility
     ''' <param name="n"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Function formatNumber(ByVal n As Single) As String
+    Function formatNumber(ByVal n As Double) As String
         Return Strings.FormatNumber(n, 2, TriState.UseDefault, TriState.UseDefault, TriState.False)
     End Function
 
@@ -57,13 +57,13 @@ Module Utility
             End If
         End If
         Try
-            Dim zip As ZipFile = ZipFile.Read(folderAppData & ArchivioZip)
-            ' Inizio Estrazione.
-            Dim entry As ZipEntry
-            For Each entry In zip
-                entry.Extract(folderAppData, ExtractExistingFileAction.OverwriteSilently)
-            Next entry
-            zip.Dispose()
+            Using zip As ZipFile = ZipFile.Read(folderAppData & ArchivioZip)
+                ' Inizio Estrazione.
+                Dim entry As ZipEntry
+                For Each entry In zip
+                    entry.Extract(folderAppData, ExtractExistingFileAction.OverwriteSilently)
+                Next entry
+            End Using
             My.Computer.FileSystem.DeleteFile(folderAppData & ArchivioZip)
             rtn = True
         Catch e As Exception

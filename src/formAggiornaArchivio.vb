@@ -35,6 +35,8 @@ Public Class formAggiornaArchivio
         Dim bytesIn As Long = e.BytesReceived
         Dim totalBytes As Long = e.TotalBytesToReceive
         Dim percentage As Integer = e.ProgressPercentage
+        ' A server that sends no length gives -1, which the bar can't take: it then stays as it is.
+        If totalBytes < 0 Then Exit Sub
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = totalBytes
         ProgressBar1.Value = bytesIn

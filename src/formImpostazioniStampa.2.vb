@@ -318,6 +318,8 @@ Partial Public Class formImpostazioniStampa
 
         PrintDialog1.Document = prtSetting
 
+        ' The page is drawn from the boxes, which must hold numbers.
+        If Not valoriValidi() Then Exit Sub
         If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             PrintDocument1.PrinterSettings.PrinterName = PrintDialog1.Document.PrinterSettings.PrinterName
             PrintDocument1.DefaultPageSettings.PaperSize = PrintDialog1.Document.DefaultPageSettings.PaperSize
@@ -396,6 +398,7 @@ Partial Public Class formImpostazioniStampa
         ' The caption carries the X and Y actually used, so each printed test shows which values
         ' produced it.
         StampaSchedina.printTest1(e, sb, My.Application.Info.Title & " - prova di stampa (X=" & GlobalVar.Sched1X.ToString & " Y=" & GlobalVar.Sched1Y.ToString & ")")
+        sb.Dispose()
 
     End Sub
 
@@ -444,6 +447,7 @@ Partial Public Class formImpostazioniStampa
         GlobalVar.Sched5ScrittaFontBold = checkSched5ScrittaFontBold.Checked
 
         StampaSchedina.printTest5(e, sb, My.Application.Info.Title & " - prova di stampa (X=" & GlobalVar.Sched5X.ToString & " Y=" & GlobalVar.Sched5Y.ToString & ")")
+        sb.Dispose()
 
     End Sub
 
@@ -455,103 +459,103 @@ Partial Public Class formImpostazioniStampa
 
     Private Sub buttonSched1Up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched1Up.Click
         ' The text is read as a number in the current culture and moved by 0.1 mm, so "12.5"
-        ' becomes "12.4". Text that is not a number throws InvalidCastException. Up lowers Y
-        ' because Y grows downwards on the page.
-        Me.textSched1Y.Text = Me.textSched1Y.Text - 0.1
+        ' becomes "12.4". Text that is not a number is left as it is. Up lowers Y because Y grows
+        ' downwards on the page.
+        If IsNumeric(Me.textSched1Y.Text) Then Me.textSched1Y.Text = Me.textSched1Y.Text - 0.1
     End Sub
 
     Private Sub buttonSched1Down_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched1Down.Click
-        Me.textSched1Y.Text = Me.textSched1Y.Text + 0.1
+        If IsNumeric(Me.textSched1Y.Text) Then Me.textSched1Y.Text = Me.textSched1Y.Text + 0.1
     End Sub
 
     Private Sub buttonSched1Left_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched1Left.Click
-        Me.textSched1X.Text = Me.textSched1X.Text - 0.1
+        If IsNumeric(Me.textSched1X.Text) Then Me.textSched1X.Text = Me.textSched1X.Text - 0.1
     End Sub
 
     Private Sub buttonSched1Right_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched1Right.Click
-        Me.textSched1X.Text = Me.textSched1X.Text + 0.1
+        If IsNumeric(Me.textSched1X.Text) Then Me.textSched1X.Text = Me.textSched1X.Text + 0.1
     End Sub
 
     Private Sub Sched1DistUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched1DistUp.Click
-        Me.textSched1DistY.Text = Me.textSched1DistY.Text - 0.1
+        If IsNumeric(Me.textSched1DistY.Text) Then Me.textSched1DistY.Text = Me.textSched1DistY.Text - 0.1
     End Sub
 
     Private Sub Sched1DistDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched1DistDown.Click
-        Me.textSched1DistY.Text = Me.textSched1DistY.Text + 0.1
+        If IsNumeric(Me.textSched1DistY.Text) Then Me.textSched1DistY.Text = Me.textSched1DistY.Text + 0.1
     End Sub
 
     Private Sub Sched1DistLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched1DistLeft.Click
-        Me.textSched1DistX.Text = Me.textSched1DistX.Text - 0.1
+        If IsNumeric(Me.textSched1DistX.Text) Then Me.textSched1DistX.Text = Me.textSched1DistX.Text - 0.1
     End Sub
 
     Private Sub Sched1DistRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched1DistRight.Click
-        Me.textSched1DistX.Text = Me.textSched1DistX.Text + 0.1
+        If IsNumeric(Me.textSched1DistX.Text) Then Me.textSched1DistX.Text = Me.textSched1DistX.Text + 0.1
     End Sub
 
     Private Sub buttonSched1ScrittaUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched1ScrittaUp.Click
         ' For the caption, Up adds 0.1 to Y and Down subtracts it, which is the opposite of the
         ' marker buttons.
-        Me.textSched1ScrittaY.Text = Me.textSched1ScrittaY.Text + 0.1
+        If IsNumeric(Me.textSched1ScrittaY.Text) Then Me.textSched1ScrittaY.Text = Me.textSched1ScrittaY.Text + 0.1
     End Sub
 
     Private Sub buttonSched1ScrittaDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched1ScrittaDown.Click
-        Me.textSched1ScrittaY.Text = Me.textSched1ScrittaY.Text - 0.1
+        If IsNumeric(Me.textSched1ScrittaY.Text) Then Me.textSched1ScrittaY.Text = Me.textSched1ScrittaY.Text - 0.1
     End Sub
 
     Private Sub buttonSched1ScrittaLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched1ScrittaLeft.Click
-        Me.textSched1ScrittaX.Text = Me.textSched1ScrittaX.Text - 0.1
+        If IsNumeric(Me.textSched1ScrittaX.Text) Then Me.textSched1ScrittaX.Text = Me.textSched1ScrittaX.Text - 0.1
     End Sub
 
     Private Sub buttonSched1ScrittaRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched1ScrittaRight.Click
-        Me.textSched1ScrittaX.Text = Me.textSched1ScrittaX.Text + 0.1
+        If IsNumeric(Me.textSched1ScrittaX.Text) Then Me.textSched1ScrittaX.Text = Me.textSched1ScrittaX.Text + 0.1
     End Sub
 
     Private Sub buttonSched5Up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5Up.Click
-        Me.textSched5Y.Text = Me.textSched5Y.Text - 0.1
+        If IsNumeric(Me.textSched5Y.Text) Then Me.textSched5Y.Text = Me.textSched5Y.Text - 0.1
     End Sub
 
     Private Sub buttonSched5Down_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5Down.Click
-        Me.textSched5Y.Text = Me.textSched5Y.Text + 0.1
+        If IsNumeric(Me.textSched5Y.Text) Then Me.textSched5Y.Text = Me.textSched5Y.Text + 0.1
     End Sub
 
     Private Sub buttonSched5Left_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5Left.Click
-        Me.textSched5X.Text = Me.textSched5X.Text - 0.1
+        If IsNumeric(Me.textSched5X.Text) Then Me.textSched5X.Text = Me.textSched5X.Text - 0.1
     End Sub
 
     Private Sub buttonSched5Right_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5Right.Click
-        Me.textSched5X.Text = Me.textSched5X.Text + 0.1
+        If IsNumeric(Me.textSched5X.Text) Then Me.textSched5X.Text = Me.textSched5X.Text + 0.1
     End Sub
 
     Private Sub Sched5DistUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched5DistUp.Click
-        Me.textSched5DistY.Text = Me.textSched5DistY.Text - 0.1
+        If IsNumeric(Me.textSched5DistY.Text) Then Me.textSched5DistY.Text = Me.textSched5DistY.Text - 0.1
     End Sub
 
     Private Sub Sched5DistDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched5DistDown.Click
-        Me.textSched5DistY.Text = Me.textSched5DistY.Text + 0.1
+        If IsNumeric(Me.textSched5DistY.Text) Then Me.textSched5DistY.Text = Me.textSched5DistY.Text + 0.1
     End Sub
 
     Private Sub Sched5DistLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched5DistLeft.Click
-        Me.textSched5DistX.Text = Me.textSched5DistX.Text - 0.1
+        If IsNumeric(Me.textSched5DistX.Text) Then Me.textSched5DistX.Text = Me.textSched5DistX.Text - 0.1
     End Sub
 
     Private Sub Sched5DistRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sched5DistRight.Click
-        Me.textSched5DistX.Text = Me.textSched5DistX.Text + 0.1
+        If IsNumeric(Me.textSched5DistX.Text) Then Me.textSched5DistX.Text = Me.textSched5DistX.Text + 0.1
     End Sub
 
     Private Sub buttonSched5ScrittaUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5ScrittaUp.Click
-        Me.textSched5ScrittaY.Text = Me.textSched5ScrittaY.Text + 0.1
+        If IsNumeric(Me.textSched5ScrittaY.Text) Then Me.textSched5ScrittaY.Text = Me.textSched5ScrittaY.Text + 0.1
     End Sub
 
     Private Sub buttonSched5ScrittaDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5ScrittaDown.Click
-        Me.textSched5ScrittaY.Text = Me.textSched5ScrittaY.Text - 0.1
+        If IsNumeric(Me.textSched5ScrittaY.Text) Then Me.textSched5ScrittaY.Text = Me.textSched5ScrittaY.Text - 0.1
     End Sub
 
     Private Sub buttonSched5ScrittaLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5ScrittaLeft.Click
-        Me.textSched5ScrittaX.Text = Me.textSched5ScrittaX.Text - 0.1
+        If IsNumeric(Me.textSched5ScrittaX.Text) Then Me.textSched5ScrittaX.Text = Me.textSched5ScrittaX.Text - 0.1
     End Sub
 
     Private Sub buttonSched5ScrittaRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonSched5ScrittaRight.Click
-        Me.textSched5ScrittaX.Text = Me.textSched5ScrittaX.Text + 0.1
+        If IsNumeric(Me.textSched5ScrittaX.Text) Then Me.textSched5ScrittaX.Text = Me.textSched5ScrittaX.Text + 0.1
     End Sub
 
     Private Sub comboPrinters_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboPrinters.SelectedIndexChanged

@@ -2,8 +2,9 @@ Partial Public Class formImpostazioniStampa
     Inherits formMaster
 
     Private Sub buttonOK_Click(sender As System.Object, e As System.EventArgs) Handles buttonOK.Click
-        ' The flag is set before any field is parsed, so it stays True even if one of the
-        ' conversions below throws.
+        ' The boxes are checked before the flag is set and anything is saved, so the conversions
+        ' below meet only numbers.
+        If Not valoriValidi() Then Exit Sub
         confirmPrintSettings = True
 
         ' The slip type is stored as the string "1" or "5", never as a number.
@@ -21,9 +22,7 @@ Partial Public Class formImpostazioniStampa
         My.Computer.Registry.SetValue(keyNamePrint, "Sched1Landscape", Sched1Landscape)
         My.Computer.Registry.SetValue(keyNamePrint, "Sched5Landscape", Sched5Landscape)
 
-        ' CSng parses with the current culture's decimal separator and throws on empty or
-        ' non-numeric text. Values already written above stay in the registry, so a failure leaves
-        ' a partly saved set.
+        ' CSng parses with the current culture's decimal separator.
         Sched1X = CSng(textSched1X.Text)
         ' Registry.SetValue stores a Single as a string value, so readers must parse it back.
         My.Computer.Registry.SetValue(keyNamePrint, "Sched1X", Sched1X)
@@ -102,10 +101,24 @@ Partial Public Class formImpostazioniStampa
         Sched5ScrittaFontBold = checkSched5ScrittaFontBold.Checked
         My.Computer.Registry.SetValue(keyNamePrint, "Sched5ScrittaFontBold", Sched5ScrittaFontBold)
 
-        ' The form is disposed only after every value has been written. Any exception above leaves
-        ' it open.
+        ' The form is disposed only after every value has been written.
         Me.Dispose()
     End Sub
+
+    ''' <summary>
+    ''' True when every position box and font size holds a number. Otherwise it says so, puts the
+    ''' focus on the first that doesn't and gives False, so nothing is converted or saved.
+    ''' </summary>
+    Private Function valoriValidi() As Boolean
+        For Each casella As Control In New Control() {textSched1X, textSched1Y, textSched1DistX, textSched1DistY, textSched1ScrittaX, textSched1ScrittaY, comboSched1ScrittaFontSize, textSched5X, textSched5Y, textSched5DistX, textSched5DistY, textSched5ScrittaX, textSched5ScrittaY, comboSched5ScrittaFontSize}
+            If Not IsNumeric(casella.Text) Then
+                MsgBox(Traduci.tradDirect("Inserire numeri validi"), MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+                casella.Focus()
+                Return False
+            End If
+        Next
+        Return True
+    End Function
 
     Private Sub buttonDefault_Click(sender As System.Object, e As System.EventArgs) Handles buttonDefault.Click
         ' Nothing is changed unless the user answers Yes.

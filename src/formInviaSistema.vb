@@ -76,12 +76,13 @@ Public Class formInviaSistema
         ' Body is the user's note, a blank line, then the footer.
         message.Body = TextBoxBody.Text & vbCrLf & vbCrLf & LabelFooter.Text
         message.Subject = "Eurojackpot 3000"
-        message.From = New MailAddress(mail)
-        message.To.Add(New MailAddress(TextTo.Text))
-        message.Attachments.Add(New Attachment(TextSystem.Text))
 
         Try
 
+            ' An address or a file that can't be had fails like the sending itself.
+            message.From = New MailAddress(mail)
+            message.To.Add(New MailAddress(TextTo.Text))
+            message.Attachments.Add(New Attachment(TextSystem.Text))
             server.Credentials = New System.Net.NetworkCredential(user, (password))
             server.Send(message)
             MsgBox("Sistema inviato correttamente", MsgBoxStyle.Information)
@@ -93,6 +94,7 @@ Public Class formInviaSistema
             ' Disposing the message also disposes its attachment, which holds the system file
             ' open.
             message.Dispose()
+            server.Dispose()
 
         End Try
 

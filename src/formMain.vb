@@ -42,6 +42,7 @@ Public Class formMain
 
         If Not formMain.PrevInstance() Then
             Me.Dispose()
+            Exit Sub
         End If
 
         Dim estensione As String = ""
@@ -94,6 +95,8 @@ Public Class formMain
     Private Sub OnFileDownloadCompleted(ByVal sender As Object, _
     ByVal e As AsyncCompletedEventArgs)
 
+        ' Each tick makes its own WebClient: it is done with once its download ends.
+        CType(sender, WebClient).Dispose()
         ' A failed download skips reading, deleting and the timer restart.
         If Not e.Error Is Nothing Then
         Else

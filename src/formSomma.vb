@@ -30,6 +30,9 @@ Public Class formSomma
         ' The sliders start unable to cross, as the Scroll handlers keep them.
         TrackBarMax.Minimum = TrackBarMin.Value
         TrackBarMin.Maximum = TrackBarMax.Value
+        ' A rejected entry goes back to the bounds shown now.
+        OLD_MIN = TrackBarMin.Value
+        OLD_MAX = TrackBarMax.Value
         If (sistemaCorrente.Somma) Then
             Check1.CheckState = CheckState.Checked
         Else
@@ -65,7 +68,9 @@ Public Class formSomma
 
     Private Sub TextBoxMin_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxMin.LostFocus
         If (IsNumeric(TextBoxMin.Text)) Then
-            If (CInt(TextBoxMin.Text) <= CInt(TextBoxMax.Text) And CInt(TextBoxMin.Text) >= TrackBarMin.Minimum) Then
+            ' Compared as Double, so a number too large for an Integer is out of range, not an
+            ' overflow.
+            If (CDbl(TextBoxMin.Text) <= CInt(TextBoxMax.Text) And CDbl(TextBoxMin.Text) >= TrackBarMin.Minimum) Then
                 TrackBarMin.Value = TextBoxMin.Text
                 OLD_MIN = TextBoxMin.Text
                 TrackBarMax.Minimum = TrackBarMin.Value
@@ -84,7 +89,7 @@ Public Class formSomma
 
     Private Sub TextBoxMax_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxMax.LostFocus
         If (IsNumeric(TextBoxMax.Text)) Then
-            If (CInt(TextBoxMax.Text) >= CInt(TextBoxMin.Text) And CInt(TextBoxMax.Text) <= TrackBarMax.Maximum) Then
+            If (CDbl(TextBoxMax.Text) >= CInt(TextBoxMin.Text) And CDbl(TextBoxMax.Text) <= TrackBarMax.Maximum) Then
                 TrackBarMax.Value = TextBoxMax.Text
                 OLD_MAX = TextBoxMax.Text
                 TrackBarMin.Maximum = TrackBarMax.Value

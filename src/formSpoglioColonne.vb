@@ -272,7 +272,7 @@ Public Class formSpoglioColonne
                 ' An amount is shown only for the last draw, because the quotas in
                 ' ammVinciteUltimo belong to that draw. A manual combination has no quotas of its
                 ' own.
-                LabelVincita.Text = formatNumber(CSng(ammVincite)) & " " & Chr(128)
+                LabelVincita.Text = formatNumber(ammVincite) & " " & Chr(128)
             Else
                 LabelVincita.Text = ""
             End If
@@ -341,14 +341,14 @@ Public Class formSpoglioColonne
             str1 = CType(TabPage1.Controls("TextboxM" & x.ToString), TextBox)
             For y = x + 1 To 5
                 str2 = CType(TabPage1.Controls("TextboxM" & y.ToString), TextBox)
-                If str1.Text = str2.Text Then
+                If Val(str1.Text) = Val(str2.Text) Then
                     MsgBox(Traduci.tradDirect("Inserire numeri validi"), MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
             Next y
         Next x
 
-        If TabPage1.Controls("TextboxM6").Text = TabPage1.Controls("TextboxM7").Text Then
+        If Val(TabPage1.Controls("TextboxM6").Text) = Val(TabPage1.Controls("TextboxM7").Text) Then
             MsgBox(Traduci.tradDirect("Inserire euronumeri validi"), MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
             Exit Sub
         End If

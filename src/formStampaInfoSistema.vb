@@ -62,8 +62,11 @@ Public Class formStampaInfoSistema
         If RadioButtonUnaCopia.Checked = True Then
             PrintDocument2.DefaultPageSettings.PrinterSettings.Copies = 1
         Else
-            ' TextBox1 holds at most two characters, so the count is 0 to 99. CShort throws
-            ' InvalidCastException on empty or non-numeric text.
+            ' TextBox1 holds at most two characters, so the count is 1 to 99; other text is refused.
+            If Not IsNumeric(TextBox1.Text) OrElse Val(TextBox1.Text) < 1 Then
+                MsgBox(tradDirect("Inserire numeri validi"), MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+                Exit Sub
+            End If
             PrintDocument2.DefaultPageSettings.PrinterSettings.Copies = CShort(TextBox1.Text)
         End If
         PrintDocument2.DocumentName = sistemaCorrente.nomeSistema + ".txt"
@@ -523,7 +526,8 @@ Public Class formStampaInfoSistema
 
         CheckBoxColonne.Enabled = True
         CheckBoxCondizionamenti.Enabled = True
-        CheckBoxProbabilita.Enabled = True
+        ' As at Load: the odds can be printed only when the system has some.
+        CheckBoxProbabilita.Enabled = sistemaCorrente.Probabilità_Vincita.Any(Function(p) p > 0)
 
 
     End Sub

@@ -31,8 +31,11 @@ Public Class formStampaSchedine
 
         fontFamily = If(radioTipoSchedina1.Checked, comboSched1ScrittaFont.Text, comboSched5ScrittaFont.Text)
 
-        ' The combo text is converted to Integer here, so text that is not numeric throws before
-        ' any validation runs.
+        ' The combo text is converted to Integer here, so text that is not numeric is refused first.
+        If Not IsNumeric(If(radioTipoSchedina1.Checked, comboSched1ScrittaFontSize.Text, comboSched5ScrittaFontSize.Text)) Then
+            MsgBox(Traduci.tradDirect("Inserire numeri validi"))
+            Exit Sub
+        End If
         fontSize = If(radioTipoSchedina1.Checked, comboSched1ScrittaFontSize.Text, comboSched5ScrittaFontSize.Text)
 
         fontBold = If(radioTipoSchedina1.Checked, checkSched1ScrittaFontBold.Checked, checkSched5ScrittaFontBold.Checked)
@@ -199,9 +202,8 @@ Public Class formStampaSchedine
         End If
 
         If CheckBoxCostoSchedina.Checked = True Then
-            ' In five-panel mode the cost is per filled panel. p = 0 means a full slip of 5. This
-            ' comes from the preview, because tipoSched is Nothing until the first print and Val
-            ' gives 0 for it. In one-panel mode the multiplier is always 1.
+            ' In five-panel mode the cost is per filled panel. p = 0 means a full slip of 5, as the
+            ' preview passes. In one-panel mode the multiplier is always 1.
             intestazioneSchedina &= If(intestazioneSchedina = "", "", " - ") & Utility.formatNumber(costoColonna * If(radioTipoSchedina5.Checked = True, If(p = 0, 5, p), 1) * getTotColEuronumeri()) & "€"
         End If
 
@@ -367,9 +369,8 @@ Public Class formStampaSchedine
     End Sub
 
     Private Sub previewIntestazioneSchedina()
-        ' tipoSched is set only in buttonStampa_Click, so before the first print this passes 0,
-        ' which getIntestazioneSchedina reads as a full five-panel slip.
-        LabelPreviewIntestazioneSchedina.Text = getIntestazioneSchedina(1, Val(tipoSched))
+        ' 0 is read by getIntestazioneSchedina as a full five-panel slip.
+        LabelPreviewIntestazioneSchedina.Text = getIntestazioneSchedina(1, 0)
     End Sub
 
     ''' <summary>

@@ -18,7 +18,7 @@ cols, draws = rows[0], rows[1:]
 def sqltype(c):
     if c == "Data": return "DATETIME"
     if c in ("Valuta", "jackpot"): return "TEXT"
-    if c.startswith("Quota"): return "REAL"
+    if c.startswith("Quota"): return "DOUBLE"  # Mono.Data.Sqlite reads REAL as Single
     return "INTEGER"
 
 os.makedirs(out, exist_ok=True)

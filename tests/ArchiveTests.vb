@@ -121,6 +121,11 @@ Public Class ArchiveTests
         Assert.Equal(40, NumeroColonne)
         Assert.Equal(7, CInt(aFreq(1).Numero))
         Assert.Equal("di 40", Forms.formArchivio.lblCount.Text)
+        ' a server that sends no length (-1) leaves the bar as it is
+        Dim f = Forms.formAggiornaArchivio
+        Dim senzaLunghezza = GetType(Net.DownloadProgressChangedEventArgs).GetConstructors(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Single().Invoke({0, Nothing, 100L, -1L})
+        GetType(formAggiornaArchivio).GetMethod("OnDownloadProgressChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, senzaLunghezza})
+        f.Dispose()
     End Sub
 
     <Fact>

@@ -101,6 +101,10 @@ Public Class ConditionTests
         Chiama(f, "TrackBarMin_Scroll")
         Assert.Equal(120, f.TrackBarMax.Minimum)
         Assert.Equal("120", f.TextBoxMin.Text)
+        ' a number too large for an Integer is out of range: the last accepted minimum comes back
+        f.TextBoxMin.Text = "99999999999"
+        Chiama(f, "TextBoxMin_LostFocus")
+        Assert.Equal("120", f.TextBoxMin.Text)
         Chiama(f, "TrackBarMin_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal("0%", f.LabelCopertura.Text)
         f.Check1.Checked = True

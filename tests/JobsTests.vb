@@ -143,6 +143,12 @@ Public Class JobsTests
                     Sub(f)
                         Dim fq = DirectCast(f, formQuote)
                         Assert.Equal("1", fq.TextBoxQuote.Text)
+                        ' an empty or zero count is refused and the form stays open
+                        For Each sbagliato In {"", "0"}
+                            fq.TextBoxQuote.Text = sbagliato
+                            Dim avvisi = WithDialogs(Sub() fq.OK.PerformClick(), Answering(DialogResult.OK))
+                            Assert.Contains("Inserire numeri validi", TextOf(avvisi.Single()))
+                        Next
                         fq.TextBoxQuote.Text = "4"
                         Assert.StartsWith(Strings.FormatNumber(15, 2), fq.LabelCostoQuota.Text)
                         fq.OK.PerformClick()

@@ -119,7 +119,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub StampaSchedineIntervalloRovesciatoRifiutato()
+    Public Sub StampaSchedineIntervalloRovesciatoEFontNonNumericoRifiutati()
         NuovoSistema(12)
         Dim f = Forms.formStampaSchedine
         f.Show()
@@ -127,9 +127,12 @@ Public Class PrintTests
         f.TextBoxPrintIntervalFrom.Text = "3"
         f.TextBoxPrintIntervalTo.Text = "2"
         Dim seen = WithDialogs(Sub() f.buttonStampa.PerformClick(), Answering(DialogResult.OK))
-        f.Close()
         Assert.Single(seen)
         Assert.Contains("Intervallo di stampa non valido!", TextOf(seen(0)))
+        f.comboSched5ScrittaFontSize.Text = "grande"
+        seen = WithDialogs(Sub() f.buttonStampa.PerformClick(), Answering(DialogResult.OK))
+        f.Close()
+        Assert.Contains("Inserire numeri validi", TextOf(seen.Single()))
     End Sub
 
     <Fact>
@@ -137,6 +140,10 @@ Public Class PrintTests
         NuovoSistema(60)
         Dim f = Forms.formStampaInfoSistema
         f.Show()
+        ' più copie senza il numero: rifiutato prima del dialogo della stampante
+        f.RadioButtonUnaCopia.Checked = False
+        f.TextBox1.Text = ""
+        Assert.Contains("Inserire numeri validi", TextOf(WithDialogs(Sub() f.ButtonStampa.PerformClick(), Answering(DialogResult.Cancel)).First()))
         Dim pagine = Stampa(f.PrintDocument1, Gestore(f), 827, 1169)
         f.Close()
         ' prima pagina: intestazione, condizionamenti, prospetto e 2 schedine; poi le altre 10
@@ -165,6 +172,13 @@ Public Class PrintTests
         NuovoSistema(1)
         Dim f = Forms.formImpostazioniStampa
         f.Show()
+        ' una casella vuota: OK e Prova di stampa la rifiutano, le frecce la lasciano com'è
+        f.textSched1X.Text = ""
+        For Each b In {f.buttonOK, f.buttonProvaStampa}
+            Assert.Contains("Inserire numeri validi", TextOf(WithDialogs(Sub() b.PerformClick(), Answering(DialogResult.Cancel)).First()))
+        Next
+        f.buttonSched1Left.PerformClick()
+        Assert.True(f.Visible)
         f.textSched1X.Text = "80"
         f.comboSched5Marcatore.SelectedIndex = 1
         Assert.True(f.upDownSched5RectW.Visible)

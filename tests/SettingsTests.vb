@@ -154,14 +154,19 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub InviaMailWithoutSmtpSaysSoAndSendsNothing()
+    Public Sub InviaMailWithoutSmtpOrRecipientSaysSoAndSendsNothing()
         GlobalVar.smtp = ""
         Dim f = Forms.formInviaSistema
         f.Show()
         f.TextTo.Text = "amico@example.org"
         Dim seen = WithDialogs(Sub() f.btnInvia.PerformClick(), Answering(DialogResult.OK))
-        f.Dispose()
         Assert.Contains("Impostare l'smtp", TextOf(seen.Single()))
+        ' an empty recipient fails as a sending does
+        GlobalVar.smtp = "127.0.0.1" : GlobalVar.usr = "io" : GlobalVar.pwd = "pw" : GlobalVar.mail = "io@example.org"
+        f.TextTo.Text = ""
+        seen = WithDialogs(Sub() f.btnInvia.PerformClick(), Answering(DialogResult.OK))
+        f.Dispose()
+        Assert.Contains("Sistema non inviato", TextOf(seen.Single()))
     End Sub
 
     <Fact>
