@@ -95,7 +95,9 @@ Module StampaSchedina
     ''' <param name="intestazioneSchedina"></param>
     ''' <remarks></remarks>
     Public Sub printText1(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal sbrush As System.Drawing.SolidBrush, ByVal intestazioneSchedina As String, ByVal fontFamily As String, ByVal fontSize As Integer, ByVal fontBold As Boolean)
-        e.Graphics.DrawString(intestazioneSchedina, New Font(fontFamily, fontSize, If(fontBold = False, FontStyle.Regular, FontStyle.Bold)), sbrush, Sched1ScrittaX, Sched1ScrittaY)
+        Using f As New Font(fontFamily, fontSize, If(fontBold = False, FontStyle.Regular, FontStyle.Bold))
+            e.Graphics.DrawString(intestazioneSchedina, f, sbrush, Sched1ScrittaX, Sched1ScrittaY)
+        End Using
     End Sub
 
 
@@ -172,7 +174,9 @@ Module StampaSchedina
         printText5(e, sbrush, intestazioneSchedina, Sched5ScrittaFont, Sched5ScrittaFontSize, Sched5ScrittaFontBold <> 0)
     End Sub
     Public Sub printText5(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal sbrush As System.Drawing.SolidBrush, ByVal intestazioneSchedina As String, ByVal fontFamily As String, ByVal fontSize As Integer, ByVal fontBold As Boolean)
-        e.Graphics.DrawString(intestazioneSchedina, New Font(fontFamily, fontSize, If(fontBold = False, FontStyle.Regular, FontStyle.Bold)), sbrush, Sched5ScrittaX, Sched5ScrittaY)
+        Using f As New Font(fontFamily, fontSize, If(fontBold = False, FontStyle.Regular, FontStyle.Bold))
+            e.Graphics.DrawString(intestazioneSchedina, f, sbrush, Sched5ScrittaX, Sched5ScrittaY)
+        End Using
     End Sub
 
 End Module
