@@ -27,7 +27,7 @@ Module GlobalVar
     Public isUpdated As Boolean = False
     Public anni() As String
     Public isClosingCancel As Boolean = False
-    Public SoglioStoricoChart(12) As Int32
+    Public SpoglioStoricoChart(12) As Int32
     Public SpoglioStoricoNumeri(5) As UInt32
     Public SpoglioStoricoEuronumeri(2) As UInt32
 

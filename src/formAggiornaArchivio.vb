@@ -24,7 +24,7 @@ Public Class formAggiornaArchivio
         Me.Dispose()
     End Sub
 
-    Private Sub btnButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
+    Private Sub btnDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
         wc = New WebClient
         AddHandler wc.DownloadProgressChanged, AddressOf OnDownloadProgressChanged
         AddHandler wc.DownloadFileCompleted, AddressOf OnFileDownloadCompleted

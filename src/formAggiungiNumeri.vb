@@ -40,8 +40,8 @@ Public Class formAggiungiNumeri
 
     Private Sub DataGridViewNC_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNC.CellContentDoubleClick
         Dim i As Byte
-        Dim rigaSelezionata As New DataGridView
-        rigaSelezionata = CType(sender, DataGridView)
+        Dim griglia As New DataGridView
+        griglia = CType(sender, DataGridView)
 
         ' Without the keep option, all 50 flags and the counter are reset before the new numbers
         ' are added.
@@ -53,7 +53,7 @@ Public Class formAggiungiNumeri
         End If
 
         ' The double-clicked cell's value is how many numbers to add.
-        For i = 1 To rigaSelezionata.CurrentCell.Value
+        For i = 1 To griglia.CurrentCell.Value
             ' Once all 50 numbers are chosen no new draw can succeed, so stopping here keeps the
             ' retry loop from running forever.
             If sistemaCorrente.n >= 50 Then Exit For
@@ -99,8 +99,8 @@ Public Class formAggiungiNumeri
     End Sub
 
     Private Sub DataGridViewNF_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNF.CellContentDoubleClick
-        Dim rigaSelezionata As New DataGridView
-        rigaSelezionata = CType(sender, DataGridView)
+        Dim griglia As New DataGridView
+        griglia = CType(sender, DataGridView)
         Dim num_corrente As Byte
 
         If CheckBox1.CheckState = CheckState.Unchecked Then
@@ -110,7 +110,7 @@ Public Class formAggiungiNumeri
             sistemaCorrente.n = 0
         End If
 
-        For j = 1 To rigaSelezionata.CurrentCell.Value
+        For j = 1 To griglia.CurrentCell.Value
             If sistemaCorrente.n >= 50 Then Exit For
 
             ' Entries that are already chosen are skipped without trying a further one, so fewer
@@ -143,8 +143,8 @@ Public Class formAggiungiNumeri
     End Sub
 
     Private Sub DataGridViewNR_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNR.CellContentDoubleClick
-        Dim rigaSelezionata As New DataGridView
-        rigaSelezionata = CType(sender, DataGridView)
+        Dim griglia As New DataGridView
+        griglia = CType(sender, DataGridView)
         Dim num_corrente As Byte
 
         If CheckBox1.CheckState = CheckState.Unchecked Then
@@ -154,7 +154,7 @@ Public Class formAggiungiNumeri
             sistemaCorrente.n = 0
         End If
 
-        For j = 1 To rigaSelezionata.CurrentCell.Value
+        For j = 1 To griglia.CurrentCell.Value
             If sistemaCorrente.n >= 50 Then Exit For
 
             num_corrente = aRit(j).Numero
@@ -184,8 +184,8 @@ Public Class formAggiungiNumeri
     End Sub
 
     Private Sub DataGridViewNP_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNP.CellContentDoubleClick
-        Dim rigaSelezionata As New DataGridView
-        rigaSelezionata = CType(sender, DataGridView)
+        Dim griglia As New DataGridView
+        griglia = CType(sender, DataGridView)
         Dim num_corrente As Byte
 
         If CheckBox1.CheckState = CheckState.Unchecked Then
@@ -195,7 +195,7 @@ Public Class formAggiungiNumeri
             sistemaCorrente.n = 0
         End If
 
-        For j = 1 To rigaSelezionata.CurrentCell.Value
+        For j = 1 To griglia.CurrentCell.Value
             If sistemaCorrente.n >= 50 Then Exit For
 
             num_corrente = aProb(j).Numero

@@ -18,7 +18,7 @@ Public Class formCondizionamenti
     ''' <summary>
     ''' Keeps the window menu's check mark in step with this window, however it was closed.
     ''' </summary>
-    Private Sub formCondizionamenti_FormClosed(ByVal sSender As Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub formCondizionamenti_FormClosed(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         'Rimuovo lo spunto dal menù dell'immagine
         formMain.menuFinestre_Condizionamenti.Checked = False
     End Sub

@@ -5,7 +5,7 @@ Public Class formElaborazioneProspettoVincite
     Public elaborazioneProspettoOK As Boolean
 
 
-    Private Sub formElaborazioneClassico_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub formElaborazioneProspettoVincite_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         If Asc(e.KeyChar) = Keys.Escape Then
             ' Any answer but Yes leaves the computation running.
             Select Case MsgBox(Traduci.tradDirect("Vuoi interrompere l'elaborazione?"), vbQuestion + vbYesNo)
@@ -27,7 +27,7 @@ Public Class formElaborazioneProspettoVincite
         End If
     End Sub
 
-    Private Sub formElaborazioneClassico_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub formElaborazioneProspettoVincite_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim i As Integer
 

@@ -34,7 +34,7 @@ Public Class formElaborazioneSpoglioStorico
             SpoglioStoricoEuronumeri(i) = 0
         Next
         For i = 0 To 12
-            SoglioStoricoChart(i) = 0
+            SpoglioStoricoChart(i) = 0
         Next
 
         ' Creazione sottoinsiemi Euronumeri all'interno del sistema corrente
@@ -125,55 +125,55 @@ Public Class formElaborazioneSpoglioStorico
                 If numeriCorrettiColonna = 0 Then
                     ' Each result maps to category 0 to 12. For example, 3+0 goes to 3, 2+1 to 1
                     ' and 5+2 to 12, while 0, 1+0, 2+0 and 1+1 all fall in 0.
-                    SoglioStoricoChart(0) += 1
+                    SpoglioStoricoChart(0) += 1
                 End If
                 If euronumeriCorrettiColonna = 0 Then
                     If numeriCorrettiColonna = 1 Then
-                        SoglioStoricoChart(0) += 1
+                        SpoglioStoricoChart(0) += 1
                     End If
                     If numeriCorrettiColonna = 2 Then
-                        SoglioStoricoChart(0) += 1
+                        SpoglioStoricoChart(0) += 1
                     End If
                     If numeriCorrettiColonna = 3 Then
-                        SoglioStoricoChart(3) += 1
+                        SpoglioStoricoChart(3) += 1
                     End If
                     If numeriCorrettiColonna = 4 Then
-                        SoglioStoricoChart(7) += 1
+                        SpoglioStoricoChart(7) += 1
                     End If
                     If numeriCorrettiColonna = 5 Then
-                        SoglioStoricoChart(10) += 1
+                        SpoglioStoricoChart(10) += 1
                     End If
                 ElseIf euronumeriCorrettiColonna = 1 Then
                     If numeriCorrettiColonna = 1 Then
-                        SoglioStoricoChart(0) += 1
+                        SpoglioStoricoChart(0) += 1
                     End If
                     If numeriCorrettiColonna = 2 Then
-                        SoglioStoricoChart(1) += 1
+                        SpoglioStoricoChart(1) += 1
                     End If
                     If numeriCorrettiColonna = 3 Then
-                        SoglioStoricoChart(5) += 1
+                        SpoglioStoricoChart(5) += 1
                     End If
                     If numeriCorrettiColonna = 4 Then
-                        SoglioStoricoChart(8) += 1
+                        SpoglioStoricoChart(8) += 1
                     End If
                     If numeriCorrettiColonna = 5 Then
-                        SoglioStoricoChart(11) += 1
+                        SpoglioStoricoChart(11) += 1
                     End If
                 ElseIf euronumeriCorrettiColonna = 2 Then
                     If numeriCorrettiColonna = 1 Then
-                        SoglioStoricoChart(2) += 1
+                        SpoglioStoricoChart(2) += 1
                     End If
                     If numeriCorrettiColonna = 2 Then
-                        SoglioStoricoChart(4) += 1
+                        SpoglioStoricoChart(4) += 1
                     End If
                     If numeriCorrettiColonna = 3 Then
-                        SoglioStoricoChart(6) += 1
+                        SpoglioStoricoChart(6) += 1
                     End If
                     If numeriCorrettiColonna = 4 Then
-                        SoglioStoricoChart(9) += 1
+                        SpoglioStoricoChart(9) += 1
                     End If
                     If numeriCorrettiColonna = 5 Then
-                        SoglioStoricoChart(12) += 1
+                        SpoglioStoricoChart(12) += 1
                     End If
                 End If
 

@@ -78,7 +78,7 @@ Public Class formImpostazioni
         Shell("explorer.exe " & labelAppFolderData.Text, AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles buttonOpenFolderDefaultSave.Click
+    Private Sub buttonOpenFolderDefaultSave_Click(sender As System.Object, e As System.EventArgs) Handles buttonOpenFolderDefaultSave.Click
 
         With FolderBrowserDialog2
             .Description = tradDirect("Seleziona cartella")

@@ -102,7 +102,7 @@ Public Class formMain
         Else
             ' Version.ToString gives four parts, so the file's version lines must use that same
             ' form to match.
-            Dim nemeroVer As String = My.Application.Info.Version.ToString
+            Dim numeroVer As String = My.Application.Info.Version.ToString
 
             Dim sr As StreamReader = New StreamReader(DestinationFile)
 
@@ -114,7 +114,7 @@ Public Class formMain
                 If line Is Nothing Then
                     Exit Do
                 Else
-                    If line = nemeroVer Then
+                    If line = numeroVer Then
                         Exit Do
                     Else
                         ' Each version line that does not match uses up the line after it as the
@@ -256,18 +256,18 @@ Public Class formMain
     Private Sub menuSistema_ProspettoVincite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSistema_ProspettoVincite.Click
 
 
-        Dim nessunaVincita As Boolean = False
+        Dim ciSonoVincite As Boolean = False
 
         ' Checks entries 0 to 5 of Probabilità_Vincita. The flag becomes True if any of them is
         ' above zero, and then the table opens directly. Otherwise the table has to be computed,
         ' which needs columns held in memory.
         For i As Integer = 0 To 5
             If sistemaCorrente.Probabilità_Vincita(i) > 0 Then
-                nessunaVincita = True
+                ciSonoVincite = True
             End If
         Next
 
-        If nessunaVincita Then
+        If ciSonoVincite Then
             formProspettoVincite.ShowDialog()
         Else
             If sistemaCorrente.colCond = 0 Then
@@ -311,7 +311,7 @@ Public Class formMain
 
     End Sub
 
-    Private Sub menuSistema_Azzera_EuroumeriSelezionati_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSistema_Azzera_EuronumeriSelezionati.Click
+    Private Sub menuSistema_Azzera_EuronumeriSelezionati_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSistema_Azzera_EuronumeriSelezionati.Click
 
         Dim nn As Integer = MsgBox(Traduci.tradDirect("Vuoi azzerare gli euroumeri in gioco?"), MsgBoxStyle.Question + MsgBoxStyle.YesNo)
 
@@ -510,7 +510,7 @@ Public Class formMain
 
     End Sub
 
-    Private Sub VaiAlSirtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuHelp_SitoWeb.Click
+    Private Sub menuHelp_SitoWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuHelp_SitoWeb.Click
 
         Try
             System.Diagnostics.Process.Start("http://www.lotterysoftware.example")

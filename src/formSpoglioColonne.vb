@@ -318,18 +318,18 @@ Public Class formSpoglioColonne
     End Sub
 
     Private Sub ButtonManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonManual.Click
-        Dim str1 As TextBox
-        Dim str2 As TextBox
+        Dim txt1 As TextBox
+        Dim txt2 As TextBox
         Dim x As Integer
         Dim y As Integer
 
         For x = 1 To 7
             ' The ControlCollection lookup by key ignores case, so "TextboxM" finds the controls
             ' named TextBoxM1..M7.
-            str1 = CType(TabPage1.Controls("TextboxM" & x.ToString), TextBox)
+            txt1 = CType(TabPage1.Controls("TextboxM" & x.ToString), TextBox)
             ' Val returns 0 for text that is not numeric, so the range test also rejects such
             ' text. All seven boxes, euronumbers included, must be within 1..50.
-            If Not IsNumeric(str1.Text) Or Val(str1.Text) <= 0 Or Val(str1.Text) > 50 Then
+            If Not IsNumeric(txt1.Text) Or Val(txt1.Text) <= 0 Or Val(txt1.Text) > 50 Then
                 MsgBox(Traduci.tradDirect("Inserire numeri validi"), MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
                 Exit Sub
             End If
@@ -338,10 +338,10 @@ Public Class formSpoglioColonne
         ' This checks every pair among the five main numbers for equality. The two euronumbers are
         ' checked on their own below, because they may repeat a main number.
         For x = 1 To 4
-            str1 = CType(TabPage1.Controls("TextboxM" & x.ToString), TextBox)
+            txt1 = CType(TabPage1.Controls("TextboxM" & x.ToString), TextBox)
             For y = x + 1 To 5
-                str2 = CType(TabPage1.Controls("TextboxM" & y.ToString), TextBox)
-                If Val(str1.Text) = Val(str2.Text) Then
+                txt2 = CType(TabPage1.Controls("TextboxM" & y.ToString), TextBox)
+                If Val(txt1.Text) = Val(txt2.Text) Then
                     MsgBox(Traduci.tradDirect("Inserire numeri validi"), MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If

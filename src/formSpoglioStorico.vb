@@ -33,7 +33,7 @@ Public Class formSpoglioStorico
     Public Sub Carica()
         ReDim appY(12)
         appX = aSpoglio
-        appY = GlobalVar.SoglioStoricoChart
+        appY = GlobalVar.SpoglioStoricoChart
         Chart1.Legends.Item("Legend1").Font = New Font("Tahoma", 9, FontStyle.Bold)
         Chart1.Legends.Item("Legend1").CustomItems.Clear()
         Chart1.Legends.Item("Legend1").ForeColor = Color.SteelBlue

@@ -97,7 +97,7 @@ Public Class formStampaInfoSistema
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         Dim centerStringFormat As StringFormat
-        Dim msgNumeroColonne As String
+        Dim msgQuote As String
         Dim msgCostoQuota As String
 
         If radioButtonInfo.Checked = True Then
@@ -122,7 +122,7 @@ Public Class formStampaInfoSistema
         End If
 
         If radioButtonPresentazione.Checked = True Then
-            msgNumeroColonne = ""
+            msgQuote = ""
             stampaHeader(sender, e)
             actualY = (actualY + 20)
             e.Graphics.DrawString(tradDirect("Quote"), fontBold, Brushes.SteelBlue, 20, actualY)
@@ -132,16 +132,16 @@ Public Class formStampaInfoSistema
             ' With a single share the full cost is shown with the singular label. Otherwise the
             ' cost per share is shown, for example 120 split into 4 shares gives 30.
             If sistemaCorrente.numeroQuote = 1 Then
-                msgNumeroColonne = Utility.formatNumber(sistemaCorrente.costoSistema) + " " + Chr(128)
-                msgNumeroColonne = CStr(sistemaCorrente.numeroQuote) + " " + tradDirect("Quota") + ": " + msgNumeroColonne
+                msgQuote = Utility.formatNumber(sistemaCorrente.costoSistema) + " " + Chr(128)
+                msgQuote = CStr(sistemaCorrente.numeroQuote) + " " + tradDirect("Quota") + ": " + msgQuote
             Else
-                msgNumeroColonne = Utility.formatNumber(sistemaCorrente.costoSistema / sistemaCorrente.numeroQuote) + " " + Chr(128)
-                msgNumeroColonne = CStr(sistemaCorrente.numeroQuote) + " " + tradDirect("Quote") + ": " + msgNumeroColonne
+                msgQuote = Utility.formatNumber(sistemaCorrente.costoSistema / sistemaCorrente.numeroQuote) + " " + Chr(128)
+                msgQuote = CStr(sistemaCorrente.numeroQuote) + " " + tradDirect("Quote") + ": " + msgQuote
             End If
             centerStringFormat = New StringFormat
             centerStringFormat.Alignment = StringAlignment.Center
             centerStringFormat.LineAlignment = StringAlignment.Center
-            e.Graphics.DrawString(msgNumeroColonne, fontQuote, Brushes.SteelBlue, New Rectangle(20, CInt(actualY), 800, 100), centerStringFormat)
+            e.Graphics.DrawString(msgQuote, fontQuote, Brushes.SteelBlue, New Rectangle(20, CInt(actualY), 800, 100), centerStringFormat)
 
         End If
 
@@ -444,7 +444,7 @@ Public Class formStampaInfoSistema
         Dim marginx As Integer
         Dim marginy As UInt32
         Dim i As UInt32
-        Dim numeroSquadre As UInt32 = 5
+        Dim colonnePerSchedina As UInt32 = 5
 
         actualY = actualY + 20
 
@@ -471,7 +471,7 @@ Public Class formStampaInfoSistema
             ' Tickets are counted on the absolute column index, so every ticket holds five columns
             ' even across page breaks. marginy keeps the ticket's top so the right-hand ticket can
             ' line up with it.
-            If (numeroSquadre = 5 And i Mod numeroSquadre = 0) Then
+            If (colonnePerSchedina = 5 And i Mod colonnePerSchedina = 0) Then
                 marginy = CUInt(actualY)
                 actualY = actualY + 20
                 e.Graphics.DrawString(tradDirect("Schedina") & " " & schedina, fontBold, Brushes.SteelBlue, marginx, actualY)
@@ -482,7 +482,7 @@ Public Class formStampaInfoSistema
 
             ' After five columns the layout moves to the right-hand slot at x = 410. After the
             ' right-hand one it wraps to a new pair below, or starts a new page.
-            If (numeroSquadre = 5 And ((i + 1) Mod numeroSquadre) = 0) Then
+            If (colonnePerSchedina = 5 And ((i + 1) Mod colonnePerSchedina) = 0) Then
                 If marginx = 40 Then
                     marginx = 410
                     actualY = marginy

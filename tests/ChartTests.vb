@@ -95,7 +95,7 @@ Public Class ChartTests
         Try
             Assert.True(risultato.Visible)
             ' 3+1 once, 5+2 once, and four results below 2+1 (0, 0, 2+0, 2+0).
-            Assert.Equal(New Integer() {4, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 1}, SoglioStoricoChart)
+            Assert.Equal(New Integer() {4, 0, 0, 0, 0, 1, 0, 0, 0, 0, 0, 0, 1}, SpoglioStoricoChart)
             Dim chart = ChartOf(risultato)
             Assert.Equal(13, chart.Series("Series1").Points.Count)
             Assert.Equal(6.0, chart.Series("Series1").Points.Sum(Function(p) p.YValue))
