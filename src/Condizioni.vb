@@ -22,7 +22,7 @@ Public Module Condizioni
             ' A button counts as selected only by its back colour, and its text is the index into
             ' the counts.
             If btn.BackColor = SFONDOPULSANTESEL Then
-                i += CLng(ptesta(CByte(btn.Text)))
+                i += ptesta(CByte(btn.Text))
             End If
         Next
 
@@ -119,7 +119,7 @@ Public Module Condizioni
         cont = 0
         For i As Int32 = 0 To 4
             For j As Int32 = 1 To 50
-                If CBool(sistemaCorrente.Numeri_Fisse(j)) And j = temp(i) Then
+                If sistemaCorrente.Numeri_Fisse(j) And j = temp(i) Then
                     cont += 1
                 End If
             Next

@@ -24,7 +24,7 @@ Module Utility
         Dim nEuro As Byte = 0
         Dim tot As Integer = 0
         For i = 0 To 8
-            If sistemaCorrente.aEuroNumeri(i) Then nEuro += 1S
+            If sistemaCorrente.aEuroNumeri(i) Then nEuro += 1
         Next
         tot = Fatt(nEuro) / (Fatt(2) * (Fatt(nEuro - 2)))
 

@@ -361,7 +361,7 @@ Public Class formAggiungiEuronumeri
         If sistemaCorrente.costoSistema > 0 Then
 
             ' For example, 10 reduced columns * 2.0 per column * 3 = 60.
-            sistemaCorrente.costoSistema = CSng(sistemaCorrente.aColRid.Count * Val(costoColonna) * Utility.getTotColEuronumeri())
+            sistemaCorrente.costoSistema = sistemaCorrente.aColRid.Count * Val(costoColonna) * Utility.getTotColEuronumeri()
             formSistemaClassico.labelCostoSis.Text = Utility.formatNumber(sistemaCorrente.costoSistema) & " " & Chr(128)
 
         End If

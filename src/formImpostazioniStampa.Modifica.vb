@@ -220,12 +220,12 @@ Partial Public Class formImpostazioniStampa
         ComboSched5CircColor.Items.Clear()
         ComboSched5CircColor.Items.Insert(0, Traduci.tradDirect("Nero"))
         ComboSched5CircColor.Items.Insert(1, Traduci.tradDirect("Grigio (risparmio inchiostro)"))
-        ComboSched5CircColor.SelectedIndex = Utility.formatNumber(GlobalVar.Sched5CircColor)
+        ComboSched5CircColor.SelectedIndex = GlobalVar.Sched5CircColor
 
         ComboSched5RectColor.Items.Clear()
         ComboSched5RectColor.Items.Insert(0, Traduci.tradDirect("Nero"))
         ComboSched5RectColor.Items.Insert(1, Traduci.tradDirect("Grigio (risparmio inchiostro)"))
-        ComboSched5RectColor.SelectedIndex = Utility.formatNumber(GlobalVar.Sched5RectColor)
+        ComboSched5RectColor.SelectedIndex = GlobalVar.Sched5RectColor
 
         textSched5ScrittaX.Text = Utility.formatNumber(GlobalVar.Sched5ScrittaX)
         textSched5ScrittaY.Text = Utility.formatNumber(GlobalVar.Sched5ScrittaY)

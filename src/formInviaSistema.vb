@@ -83,7 +83,7 @@ Public Class formInviaSistema
             message.From = New MailAddress(mail)
             message.To.Add(New MailAddress(TextTo.Text))
             message.Attachments.Add(New Attachment(TextSystem.Text))
-            server.Credentials = New System.Net.NetworkCredential(user, (password))
+            server.Credentials = New System.Net.NetworkCredential(user, password)
             server.Send(message)
             MsgBox("Sistema inviato correttamente", MsgBoxStyle.Information)
 

@@ -2,10 +2,6 @@ Imports System.Windows.Forms
 Imports Eurojackpot_3000.GlobalVar
 
 Public Class formSomma
-    ''' <summary>
-    ''' 15 and 240 are also written as literals in Annulla_Click and OK_Click, so change them
-    ''' together.
-    ''' </summary>
     Public MIN As Integer = 15
     Public MAX As Integer = 240
     Public OLD_MIN As Integer = 15
@@ -108,7 +104,7 @@ Public Class formSomma
         ' And binds tighter than Or, so this reads (SommaMin > 15 And SommaMin <> 0) Or (SommaMax
         ' < 240 And SommaMax <> 0). It is true only when the stored range is narrower than
         ' 15..240; otherwise the sum condition is cleared on formCondizionamenti.
-        If (sistemaCorrente.SommaMin > 15 And sistemaCorrente.SommaMin <> 0 Or sistemaCorrente.SommaMax < 240 And sistemaCorrente.SommaMax <> 0) Then
+        If (sistemaCorrente.SommaMin > MIN And sistemaCorrente.SommaMin <> 0 Or sistemaCorrente.SommaMax < MAX And sistemaCorrente.SommaMax <> 0) Then
             Me.Dispose()
         Else
             formCondizionamenti.lblCondSomma.ForeColor = FONTPULSANTE
@@ -125,7 +121,7 @@ Public Class formSomma
         If (Check1.CheckState = CheckState.Checked) Then
             ' With Check1 ticked but the full 15..240 range, Somma stays False, because the filter
             ' would exclude nothing.
-            If (sistemaCorrente.SommaMin > 15 And sistemaCorrente.SommaMin <> 0 Or sistemaCorrente.SommaMax < 240 And sistemaCorrente.SommaMax <> 0) Then
+            If (sistemaCorrente.SommaMin > MIN And sistemaCorrente.SommaMin <> 0 Or sistemaCorrente.SommaMax < MAX And sistemaCorrente.SommaMax <> 0) Then
                 sistemaCorrente.Somma = True
                 formCondizionamenti.lblCondSomma.ForeColor = FONTPULSANTESEL
                 formCondizionamenti.lblCondSomma.Image = SFONDOBOTTONECONDOVER

@@ -148,18 +148,18 @@ Public Class formSpoglioColonne
 
         ' Every check starts all tier counters at 0; below only the tiers that have at least one
         ' winning column are written.
-        lblCinque.Text = CStr(0)
-        lblQuattro.Text = CStr(0)
-        lblTre.Text = CStr(0)
-        lblCinqueUno.Text = CStr(0)
-        lblQuattroUno.Text = CStr(0)
-        lblTreUno.Text = CStr(0)
-        lblDueUno.Text = CStr(0)
-        lblCinqueDue.Text = CStr(0)
-        lblQuattroDue.Text = CStr(0)
-        lblTreDue.Text = CStr(0)
-        lblDueDue.Text = CStr(0)
-        lblUnoDue.Text = CStr(0)
+        lblCinque.Text = "0"
+        lblQuattro.Text = "0"
+        lblTre.Text = "0"
+        lblCinqueUno.Text = "0"
+        lblQuattroUno.Text = "0"
+        lblTreUno.Text = "0"
+        lblDueUno.Text = "0"
+        lblCinqueDue.Text = "0"
+        lblQuattroDue.Text = "0"
+        lblTreDue.Text = "0"
+        lblDueDue.Text = "0"
+        lblUnoDue.Text = "0"
 
         'scorro le colonne
         For i = 0 To GlobalVar.sistemaCorrente.aColRid.Count - 1

@@ -78,7 +78,7 @@ Public Class formStatistiche
                 For i As Integer = 0 To 8
                     ' Bucket lower bounds 0, 25, 50 … 200. The legend turns them into "1 to 25",
                     ' "26 to 50" … and the last bucket "201 to 240".
-                    appX(i) = ((i * 25) + 0)
+                    appX(i) = i * 25
                     appY(i) = 0
                 Next
                 ' appY now takes the shared aSomma array, so the zeros set above are not what gets
