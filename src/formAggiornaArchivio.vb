@@ -34,7 +34,6 @@ Public Class formAggiornaArchivio
     Private Sub OnDownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
         Dim bytesIn As Long = e.BytesReceived
         Dim totalBytes As Long = e.TotalBytesToReceive
-        Dim percentage As Integer = e.ProgressPercentage
         ' A server that sends no length gives -1, which the bar can't take: it then stays as it is.
         If totalBytes < 0 Then Exit Sub
         ProgressBar1.Minimum = 0

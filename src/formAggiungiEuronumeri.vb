@@ -6,7 +6,6 @@ Public Class formAggiungiEuronumeri
     Private Sub AggiungiEuronumeri_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim i As Integer
         Dim j As Integer
-        Dim k As Integer
 
         With DataGridViewNC
 

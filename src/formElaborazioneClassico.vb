@@ -69,8 +69,6 @@ Public Class formElaborazioneClassico
         Dim a, b, c, d, e As UInteger
         Dim ok As Boolean
 
-        Dim Num_Gar As Date
-        Num_Gar = Nothing
 
         Dim Num_Gar3 As UInteger
 

@@ -58,8 +58,6 @@ Public Class formElaborazioneProspettoVincite
         'CON LA COLONNA CONDOTTA IN ESAME.
         Dim i, j, PuntiMAX As Integer
         Dim m As UInteger
-        Dim prendiIN As Date
-        prendiIN = Nothing
         Dim idColRid As UInteger
         Dim idColCond As UInteger
 

@@ -73,8 +73,6 @@ Public Class formElaborazioneSpoglioStorico
 
 
     Private Sub elaboraSistema()
-        Dim tempoApp As Date       ' Variabile di appoggio per calcolo tempo
-        tempoApp = New Date
 
         Dim j As UInteger   ' Indice di ciclo
         Dim i As Integer    ' Indice di ciclo

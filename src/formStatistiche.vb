@@ -69,8 +69,6 @@ Public Class formStatistiche
         Select Case tipo
             Case "Somma"
                 Dim l As String
-                Dim h As Integer
-                h = 15
                 ReDim appX(8)
                 ReDim appY(8)
                 appX(0) = 0
