@@ -307,7 +307,7 @@ Public Class formElaborazioneClassico
         Dim ok As Boolean = True
 
         If sistemaCorrente.Fisse And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.fisse(aCurrentCol)))
+            Condizioni.cont = Condizioni.fisse(aCurrentCol)
             If sistemaCorrente.NumeroFisse = Condizioni.cont Then
                 ok = True
             Else
@@ -318,7 +318,7 @@ Public Class formElaborazioneClassico
         ' CByte throws on values above 255. A five-number sum is at most 50+49+48+47+46 = 240, so
         ' it fits.
         If sistemaCorrente.Somma And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.somma(aCurrentCol)))
+            Condizioni.cont = Condizioni.somma(aCurrentCol)
             If Condizioni.cont >= sistemaCorrente.SommaMin And Condizioni.cont <= sistemaCorrente.SommaMax Then
                 ok = True
             Else
@@ -327,7 +327,7 @@ Public Class formElaborazioneClassico
         End If
 
         If sistemaCorrente.Pari And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.pari(aCurrentCol)))
+            Condizioni.cont = Condizioni.pari(aCurrentCol)
             ' Each Ammessi array must be indexable by every value its counting function can
             ' return.
             If sistemaCorrente.PariAmmessi(Condizioni.cont) Then
@@ -338,7 +338,7 @@ Public Class formElaborazioneClassico
         End If
 
         If sistemaCorrente.Consecutivi And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.consecutivi(aCurrentCol)))
+            Condizioni.cont = Condizioni.consecutivi(aCurrentCol)
             If sistemaCorrente.ConsecutiviAmmessi(Condizioni.cont) Then
                 ok = True
             Else
@@ -347,7 +347,7 @@ Public Class formElaborazioneClassico
         End If
 
         If sistemaCorrente.Simmetrie And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.simmetrie(aCurrentCol)))
+            Condizioni.cont = Condizioni.simmetrie(aCurrentCol)
             If sistemaCorrente.SimmetrieAmmesse(Condizioni.cont) Then
                 ok = True
             Else
@@ -356,7 +356,7 @@ Public Class formElaborazioneClassico
         End If
 
         If sistemaCorrente.Paralleli And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.paralleli(aCurrentCol)))
+            Condizioni.cont = Condizioni.paralleli(aCurrentCol)
             If sistemaCorrente.ParalleliAmmessi(Condizioni.cont) Then
                 ok = True
             Else
@@ -365,7 +365,7 @@ Public Class formElaborazioneClassico
         End If
 
         If sistemaCorrente.Gemelli And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.gemelli(aCurrentCol)))
+            Condizioni.cont = Condizioni.gemelli(aCurrentCol)
             If sistemaCorrente.GemelliAmmessi(Condizioni.cont) Then
                 ok = True
             Else
@@ -374,7 +374,7 @@ Public Class formElaborazioneClassico
         End If
 
         If sistemaCorrente.Decine And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.decine(aCurrentCol)))
+            Condizioni.cont = Condizioni.decine(aCurrentCol)
             If sistemaCorrente.DecineAmmesse(Condizioni.cont) Then
                 ok = True
             Else
@@ -383,7 +383,7 @@ Public Class formElaborazioneClassico
         End If
 
         If sistemaCorrente.Complementari And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.complementari(aCurrentCol)))
+            Condizioni.cont = Condizioni.complementari(aCurrentCol)
             If sistemaCorrente.ComplementariAmmessi(Condizioni.cont) Then
                 ok = True
             Else
@@ -392,7 +392,7 @@ Public Class formElaborazioneClassico
         End If
 
         If sistemaCorrente.Vertibili And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.vertibili(aCurrentCol)))
+            Condizioni.cont = Condizioni.vertibili(aCurrentCol)
             If sistemaCorrente.VertibiliAmmessi(Condizioni.cont) Then
                 ok = True
             Else
@@ -401,7 +401,7 @@ Public Class formElaborazioneClassico
         End If
 
         If sistemaCorrente.Cadenze And ok Then
-            Condizioni.cont = CByte(CStr(Condizioni.cadenze(aCurrentCol)))
+            Condizioni.cont = Condizioni.cadenze(aCurrentCol)
             If sistemaCorrente.CadenzeAmmesse(Condizioni.cont) Then
                 ok = True
             Else

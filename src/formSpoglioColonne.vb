@@ -383,11 +383,9 @@ Public Class formSpoglioColonne
 
     Private Sub ButtonCheckCondizioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCheckCondizioni.Click
         Dim x As UInteger
-        Dim sx As String
 
         If GlobalVar.sistemaCorrente.Somma = True Then
-            sx = Condizioni.somma(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.somma(aCurrentCol)
             ' The sum must fall within SommaMin and SommaMax, both limits included.
             If (x >= GlobalVar.sistemaCorrente.SommaMin) And (x <= GlobalVar.sistemaCorrente.SommaMax) Then
                 lblCondSomma.Image = IMMAGINESPOGLIOOK
@@ -397,8 +395,7 @@ Public Class formSpoglioColonne
         End If
 
         If GlobalVar.sistemaCorrente.Pari = True Then
-            sx = Condizioni.pari(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.pari(aCurrentCol)
             ' The count returned by Condizioni is used directly as an index into the flags of
             ' allowed values.
             If GlobalVar.sistemaCorrente.PariAmmessi(x) = True Then
@@ -409,8 +406,7 @@ Public Class formSpoglioColonne
         End If
 
         If GlobalVar.sistemaCorrente.Consecutivi = True Then
-            sx = Condizioni.consecutivi(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.consecutivi(aCurrentCol)
             If GlobalVar.sistemaCorrente.ConsecutiviAmmessi(x) = True Then
                 lblCondConsecutivi.Image = IMMAGINESPOGLIOOK
             Else
@@ -419,8 +415,7 @@ Public Class formSpoglioColonne
         End If
 
         If GlobalVar.sistemaCorrente.Simmetrie = True Then
-            sx = Condizioni.simmetrie(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.simmetrie(aCurrentCol)
             If GlobalVar.sistemaCorrente.SimmetrieAmmesse(x) = True Then
                 lblCondSimmetrie.Image = IMMAGINESPOGLIOOK
             Else
@@ -429,8 +424,7 @@ Public Class formSpoglioColonne
         End If
 
         If GlobalVar.sistemaCorrente.Paralleli = True Then
-            sx = Condizioni.paralleli(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.paralleli(aCurrentCol)
             If GlobalVar.sistemaCorrente.ParalleliAmmessi(x) = True Then
                 lblCondParalleli.Image = IMMAGINESPOGLIOOK
             Else
@@ -439,8 +433,7 @@ Public Class formSpoglioColonne
         End If
 
         If GlobalVar.sistemaCorrente.Gemelli = True Then
-            sx = Condizioni.gemelli(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.gemelli(aCurrentCol)
             If GlobalVar.sistemaCorrente.GemelliAmmessi(x) = True Then
                 lblCondGemelli.Image = IMMAGINESPOGLIOOK
             Else
@@ -449,8 +442,7 @@ Public Class formSpoglioColonne
         End If
 
         If GlobalVar.sistemaCorrente.Decine = True Then
-            sx = Condizioni.decine(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.decine(aCurrentCol)
             If GlobalVar.sistemaCorrente.DecineAmmesse(x) = True Then
                 lblCondDecine.Image = IMMAGINESPOGLIOOK
             Else
@@ -459,8 +451,7 @@ Public Class formSpoglioColonne
         End If
 
         If GlobalVar.sistemaCorrente.Complementari = True Then
-            sx = Condizioni.complementari(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.complementari(aCurrentCol)
             If GlobalVar.sistemaCorrente.ComplementariAmmessi(x) = True Then
                 lblCondComplementari.Image = IMMAGINESPOGLIOOK
             Else
@@ -469,8 +460,7 @@ Public Class formSpoglioColonne
         End If
 
         If GlobalVar.sistemaCorrente.Vertibili = True Then
-            sx = Condizioni.vertibili(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.vertibili(aCurrentCol)
             If GlobalVar.sistemaCorrente.VertibiliAmmessi(x) = True Then
                 lblCondVertibili.Image = IMMAGINESPOGLIOOK
             Else
@@ -479,8 +469,7 @@ Public Class formSpoglioColonne
         End If
 
         If GlobalVar.sistemaCorrente.Cadenze = True Then
-            sx = Condizioni.cadenze(aCurrentCol)
-            x = CUInt(sx)
+            x = Condizioni.cadenze(aCurrentCol)
             If GlobalVar.sistemaCorrente.CadenzeAmmesse(x) = True Then
                 lblCondCadenze.Image = IMMAGINESPOGLIOOK
             Else
