@@ -323,7 +323,7 @@ Module Inizializza
     ''' </summary>
     Sub azzeraNumeri()
         Dim i As Byte
-        Dim labelNumero As New Label
+        Dim labelNumero As Label
 
         'RESET GRAFICO NUMERI
         For i = 1 To 50
@@ -378,7 +378,7 @@ Module Inizializza
     ''' </summary>
     Sub azzeraEuronumeri()
         Dim i As Byte
-        Dim labelNumero As New Label
+        Dim labelNumero As Label
 
         'RESET GRAFICO NUMERI
         For i = 1 To 8

@@ -119,7 +119,7 @@ Public Class formAggiungiEuronumeri
 
     Private Sub DataGridViewNC_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNC.CellContentDoubleClick
 
-        Dim sender_NC As New DataGridView
+        Dim sender_NC As DataGridView
 
         sender_NC = CType(sender, DataGridView)
 
@@ -181,7 +181,7 @@ Public Class formAggiungiEuronumeri
 
     Private Sub DataGridViewNF_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNF.CellContentDoubleClick
 
-        Dim sender_NF As New DataGridView
+        Dim sender_NF As DataGridView
         Dim temp As Byte
 
         sender_NF = CType(sender, DataGridView)
@@ -236,7 +236,7 @@ Public Class formAggiungiEuronumeri
 
     Private Sub DataGridViewNR_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNR.CellContentDoubleClick
 
-        Dim sender_NR As New DataGridView
+        Dim sender_NR As DataGridView
         Dim temp As Byte
 
         sender_NR = CType(sender, DataGridView)
@@ -288,7 +288,7 @@ Public Class formAggiungiEuronumeri
 
     Private Sub DataGridViewNP_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNP.CellContentDoubleClick
 
-        Dim sender_NP As New DataGridView
+        Dim sender_NP As DataGridView
         Dim temp As Byte
 
         sender_NP = CType(sender, DataGridView)

@@ -40,7 +40,7 @@ Public Class formAggiungiNumeri
 
     Private Sub DataGridViewNC_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNC.CellContentDoubleClick
         Dim i As Byte
-        Dim griglia As New DataGridView
+        Dim griglia As DataGridView
         griglia = CType(sender, DataGridView)
 
         ' Without the keep option, all 50 flags and the counter are reset before the new numbers
@@ -99,7 +99,7 @@ Public Class formAggiungiNumeri
     End Sub
 
     Private Sub DataGridViewNF_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNF.CellContentDoubleClick
-        Dim griglia As New DataGridView
+        Dim griglia As DataGridView
         griglia = CType(sender, DataGridView)
         Dim num_corrente As Byte
 
@@ -143,7 +143,7 @@ Public Class formAggiungiNumeri
     End Sub
 
     Private Sub DataGridViewNR_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNR.CellContentDoubleClick
-        Dim griglia As New DataGridView
+        Dim griglia As DataGridView
         griglia = CType(sender, DataGridView)
         Dim num_corrente As Byte
 
@@ -184,7 +184,7 @@ Public Class formAggiungiNumeri
     End Sub
 
     Private Sub DataGridViewNP_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewNP.CellContentDoubleClick
-        Dim griglia As New DataGridView
+        Dim griglia As DataGridView
         griglia = CType(sender, DataGridView)
         Dim num_corrente As Byte
 
