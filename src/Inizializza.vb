@@ -1001,7 +1001,6 @@ Module Inizializza
     ''' written back, empty ones included, and empty ones are hidden.
     ''' </summary>
     Sub RimuoviFilerecenti(ByVal nomefile As String)
-        Dim elimCorrente As Boolean = False
 
         If nomefile = filerecente1 Then
             filerecente1 = filerecente2

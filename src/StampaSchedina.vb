@@ -27,8 +27,6 @@ Module StampaSchedina
     ''' <param name="textSched"></param>
     ''' <remarks></remarks>
     Public Sub printTest1(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal sbrush As System.Drawing.SolidBrush, ByVal textSched As String)
-        Dim pX As Integer = 0
-        Dim pY As Integer = 0
         For i As Integer = 1 To 1 * 50
             printNumber1(e, sbrush, i)
         Next
@@ -109,8 +107,6 @@ Module StampaSchedina
     ''' <param name="intestazioneSchedina"></param>
     ''' <remarks></remarks>
     Public Sub printTest5(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal sbrush As System.Drawing.SolidBrush, ByVal intestazioneSchedina As String)
-        Dim pX As Integer = 0
-        Dim pY As Integer = 0
         For j As Integer = 1 To 5
             For i As Integer = 1 To 1 * 50
                 printNumber5(e, sbrush, i, j)

@@ -110,7 +110,6 @@ Public Class formStampaSchedine
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim printReturn As Boolean = False
 
         ' StampaSchedina receives this Graphics with millimetre units already set.
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
